@@ -1,0 +1,4 @@
+Partial Class HS
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,144 @@
+Public Class ServerStoppen
+    Private Sub ServerStoppen_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Try
+            ' The columns are created on Load, and rows are only added later on Shown, because
+            ' Rows.Add needs the columns to exist.
+            GridView()
+        Catch
+            Programmfehler.showerror(Err.Description, Err.Erl, Err.LastDllError, Err.Number, Err.Source, Err.GetException.ToString, Err.HelpFile)
+            Programmfehler.ShowDialog()
+            Exit Sub
+        End Try
+    End Sub
+
+    Private Sub Get_Werte()
+        ' The rows are cleared first so that each refresh does not add duplicate rows.
+        PluginGrid.Rows.Clear()
+        Dim proc As Process() = Process.GetProcesses
+        For Each x In proc
+            If x.ProcessName = "ts3server" Then
+                ' The values must stay in the same order as the columns added in GridView. Reading
+                ' Handle or StartTime can throw if access to the process is denied, which ends the
+                ' whole refresh.
+                PluginGrid.Rows.Add(x.ProcessName, x.Id, x.BasePriority, x.Handle, x.StartTime, x.Responding)
+            End If
+        Next
+        ' AllowUserToAddRows is off, so there is no empty new row and the count equals the number
+        ' of matched processes.
+        Anzeige.Text = "Prozesse: " & PluginGrid.Rows.Count.ToString
+    End Sub
+    Private Sub ServerStoppen_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
+        Try
+            Get_Werte()
+        Catch
+            Programmfehler.showerror(Err.Description, Err.Erl, Err.LastDllError, Err.Number, Err.Source, Err.GetException.ToString, Err.HelpFile)
+            Programmfehler.ShowDialog()
+            Exit Sub
+        End Try
+    End Sub
+
+    Private Sub Stoppen()
+        Dim id As Integer
+        Dim proz As Process
+        For Each row In PluginGrid.SelectedRows
+            ' Column 1 holds the process ID because GridView adds the columns in the order name,
+            ' ID, priority, handle, start time, responding. MultiSelect is off, so at most one row
+            ' is read.
+            id = CInt(PluginGrid(1, PluginGrid.Rows.IndexOf(row)).Value)
+        Next
+        ' The ID stays 0 when no row is selected, so nothing is stopped.
+        If id = 0 Then Exit Sub
+
+        If MsgBox("Willst du wirklich den Prozess mit der ID " & id & " beenden?", MsgBoxStyle.YesNo + MsgBoxStyle.Question) = MsgBoxResult.No Then
+            Exit Sub
+        End If
+        ' GetProcessById throws if the process has already ended, and Button1_Click then shows the
+        ' error dialog.
+        proz = Process.GetProcessById(id)
+        ' CloseMainWindow only asks the process to close. Kill then ends it either way.
+        proz.CloseMainWindow()
+        proz.Kill()
+        ' WaitForExit blocks the window until the process is gone, so the refreshed list no longer
+        ' shows it.
+        proz.WaitForExit()
+        Get_Werte()
+    End Sub
+
+    Private Sub GridView()
+        PluginGrid.BackgroundColor = Color.White 'Set Grid Farbe des Hintergrundes
+        PluginGrid.BorderStyle = BorderStyle.FixedSingle 'Rand
+        PluginGrid.AllowUserToAddRows = False 'Zeilen können vom Nutzer nicht hinzugefügt werden
+        PluginGrid.AllowUserToDeleteRows = False 'Zeilen können vom Nutzer nicht gelöscht werden
+        PluginGrid.AllowUserToOrderColumns = False 'Nutzer kann die Spalten nicht verschieben
+        PluginGrid.ReadOnly = True 'Nur Lesen. Daten können nicht manipuliert werden.
+        PluginGrid.SelectionMode = DataGridViewSelectionMode.FullRowSelect 'Ganze Zeile wird beim Anklicken markiert
+        PluginGrid.MultiSelect = False 'Es sind keine Mehrfachauswahlen möglich
+        PluginGrid.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.None 'Autosize der Zellinhalte ist deaktiviert
+        PluginGrid.AllowUserToResizeColumns = False 'Die größe der Spalten kann vom User nicht geändert werden
+        PluginGrid.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing 'Die Spalte kann vom User nicht geändert werden.
+        PluginGrid.AllowUserToResizeRows = False
+        PluginGrid.ColumnHeadersHeight = 40
+        PluginGrid.RowHeadersWidthSizeMode = DataGridViewRowHeadersWidthSizeMode.DisableResizing
+        PluginGrid.BorderStyle = BorderStyle.None
+        PluginGrid.DefaultCellStyle.SelectionBackColor = Color.LightCyan
+        PluginGrid.DefaultCellStyle.SelectionForeColor = Color.Black
+        PluginGrid.RowHeadersDefaultCellStyle.SelectionBackColor = Color.Empty
+        PluginGrid.RowsDefaultCellStyle.BackColor = Color.WhiteSmoke
+        PluginGrid.AlternatingRowsDefaultCellStyle.BackColor = Color.WhiteSmoke
+        PluginGrid.ColumnHeadersDefaultCellStyle.ForeColor = Color.MediumSeaGreen
+        PluginGrid.ColumnHeadersDefaultCellStyle.BackColor = Color.MediumSeaGreen
+        PluginGrid.RowHeadersDefaultCellStyle.BackColor = Color.MediumSeaGreen
+        PluginGrid.RowHeadersBorderStyle = DataGridViewHeaderBorderStyle.None
+
+        Dim PNameColumn As New DataGridViewTextBoxColumn
+        Dim PIDColumn As New DataGridViewTextBoxColumn
+        Dim PPriorColumn As New DataGridViewTextBoxColumn
+        Dim PHandleColumn As New DataGridViewTextBoxColumn
+        Dim PStartColumn As New DataGridViewTextBoxColumn
+        Dim PRespColumn As New DataGridViewTextBoxColumn
+
+        PNameColumn.HeaderText = "Prozessname"
+        PNameColumn.Width = 80
+        PluginGrid.Columns.Add(PNameColumn)
+
+        PIDColumn.HeaderText = "ProzessID"
+        PIDColumn.Width = 60
+        PluginGrid.Columns.Add(PIDColumn)
+
+        PPriorColumn.HeaderText = "Priorität"
+        PPriorColumn.Width = 60
+        PluginGrid.Columns.Add(PPriorColumn)
+
+        PHandleColumn.HeaderText = "Prozess Handle"
+        PHandleColumn.Width = 60
+        PluginGrid.Columns.Add(PHandleColumn)
+
+        PStartColumn.HeaderText = "Startzeit"
+        PStartColumn.Width = 120
+        PluginGrid.Columns.Add(PStartColumn)
+
+        PRespColumn.HeaderText = "reagiert?"
+        PRespColumn.Width = 70
+        PluginGrid.Columns.Add(PRespColumn)
+    End Sub
+
+    Private Sub ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem1.Click
+        Try
+            Get_Werte()
+        Catch
+            Programmfehler.showerror(Err.Description, Err.Erl, Err.LastDllError, Err.Number, Err.Source, Err.GetException.ToString, Err.HelpFile)
+            Programmfehler.ShowDialog()
+            Exit Sub
+        End Try
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Try
+            Stoppen()
+        Catch
+            Programmfehler.showerror(Err.Description, Err.Erl, Err.LastDllError, Err.Number, Err.Source, Err.GetException.ToString, Err.HelpFile)
+            Programmfehler.ShowDialog()
+            Exit Sub
+        End Try
+    End Sub
+End Class
