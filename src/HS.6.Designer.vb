@@ -1,4 +1,0 @@
-Partial Class HS
-    Inherits System.Windows.Forms.Form
-
-End Class
