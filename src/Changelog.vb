@@ -32,7 +32,7 @@ Public Class Changelog
         If My.Computer.FileSystem.FileExists(i.P & "/Update/Changelog.txt") Then My.Computer.FileSystem.DeleteFile(i.P & "/Update/Changelog.txt")
 
         Dim WC As Net.WebClient = New Net.WebClient
-        Dim CurDownload As String = "https://downloads.example/TS3ServerCreator/master/Changelog.txt"
+        Dim CurDownload As String = My.Settings.ChangelogURL
         WC.DownloadFileAsync(New Uri(CurDownload), i.P & "/Update/Changelog.txt")
 
         ' Waits for the download so the file is complete before it is opened.

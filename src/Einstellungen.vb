@@ -65,7 +65,7 @@ Module Einstellungen
         ' The IP fields are filled only after the file has been read without an exception.
         Dim tempI As New Infos
         HS.Private_IP.Text = tempI.IP
-        HS.Network_IP.Text = tempI.GetExternalIP("http://checkip.dyndns.org/", "216.146.43.70")
+        HS.Network_IP.Text = tempI.GetExternalIP(My.Settings.IPProvider, My.Settings.IPProviderHost)
     End Sub
 
     ''' <summary>

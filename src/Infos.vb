@@ -1,13 +1,13 @@
 Public Class Infos
 	Public FTPPw As String = "<FTP_PASSWORD>"
 	Public FTPUser As String = "<FTP_USER>"
-	Public FTPPfad As String = "ftp://<FTP_USER>@ftp.example/"
+	Public FTPPfad As String = My.Settings.FTPPfad
 	''' <summary>
 	''' Local host's first address, resolved on every construction; not the external IP.
 	''' </summary>
 	Public IP As String = System.Net.Dns.GetHostByName(System.Net.Dns.GetHostName).AddressList(0).ToString()
 	Public SMTPPort As Integer = 587
-	Public SMTPServer As String = "	smtp.web.de"
+	Public SMTPServer As String = My.Settings.SMTPServer
 	Public SMTPMail As String = "noreply@mailer.example"
 	Public E As String = "<SMTP_PASSWORD>"
 	Function P() As String

@@ -91,7 +91,7 @@ Module Internet
         Try
             ' Any failure, such as no network or an unreachable host, ends up as False instead of
             ' an exception.
-            If My.Computer.Network.Ping("203.0.113.11") = True Then
+            If My.Computer.Network.Ping(My.Settings.PingServer) = True Then
                 Return True
             Else
                 Return False
