@@ -11,5 +11,5 @@ standins_config TS3ServerCreator.exe.config
 if [ -n "${DISPLAY:-}" ]; then
   MONO_IOMAP=all mono TS3ServerCreator.exe
 else
-  MONO_IOMAP=all xvfb-run -a -s "-screen 0 1400x900x24" mono TS3ServerCreator.exe
+  MONO_IOMAP=all xvfb-run -a -s "-screen 0 1600x1000x24" mono TS3ServerCreator.exe
 fi

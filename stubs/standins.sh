@@ -18,13 +18,15 @@ wait_port() {
 
 standins_config() {
   /usr/bin/python3 - "$1" <<'PY'
-import os, sys, xml.etree.ElementTree as ET
-tree = ET.parse(sys.argv[1])
-for setting in tree.iter("setting"):
-    value = os.environ.get("TS3_" + setting.get("name"))
-    if value is not None:
-        setting.find("value").text = value
-tree.write(sys.argv[1], encoding="utf-8", xml_declaration=True)
+import os, re, sys
+from xml.sax.saxutils import escape
+path = sys.argv[1]
+text = open(path, encoding="utf-8").read()
+for name, value in os.environ.items():
+    if name.startswith("TS3_"):
+        pattern = r'(<setting name="%s"[^>]*>\s*<value>).*?(</value>)' % re.escape(name[4:])
+        text = re.sub(pattern, lambda m: m.group(1) + escape(value) + m.group(2), text, flags=re.S)
+open(path, "w", encoding="utf-8").write(text)
 PY
 }
 
