@@ -33,9 +33,10 @@ Public Class Changelog
 
         Dim WC As Net.WebClient = New Net.WebClient
         Dim CurDownload As String = My.Settings.ChangelogURL
-        WC.DownloadFileAsync(New Uri(CurDownload), i.P & "/Update/Changelog.txt")
+        WC.DownloadFile(New Uri(CurDownload), i.P & "/Update/Changelog.txt")
 
-        ' Waits for the download so the file is complete before it is opened.
+        ' DownloadFile returns with the file complete (under Mono, DownloadFileAsync never finished
+        ' while this loop held the form's thread), so this loop ends at once.
         Do While WC.IsBusy
             'do nothing
         Loop
