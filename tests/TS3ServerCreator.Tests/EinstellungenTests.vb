@@ -1,6 +1,10 @@
 Imports TS3ServerCreator
 
 Public Class EinstellungenTests
+    Public Sub New()
+        Standins.Use()
+    End Sub
+
     <Fact>
     Public Sub Ride_Settings_then_Read_Out_Settings_gives_the_same_fields()
         Dim hs = TS3ServerCreator.My.MyProject.Forms.HS
