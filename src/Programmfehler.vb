@@ -70,6 +70,8 @@ Public Class Programmfehler
             smtp.EnableSsl = True
             smtp.Send(newmail)
             MsgBox("Der Fehlerbericht wurde versendet! Wir danken ihnen dass sie uns dabei unterstützen das Programm weiter zu verbessern. Sollten die Probleme weiterhin bestehen kontaktieren sie bitte den Support ", MsgBoxStyle.Information)
+            ' Under Mono a disabled form does not close.
+            Me.Enabled = True
             Me.Close()
         Catch ex As Exception
             MessageBox.Show("Bei der Datenweiterleitung trat der Fehler '" & ex.Message & "' auf! Bitte Probiere es später erneut", "Support anfordern", MessageBoxButtons.OK, MessageBoxIcon.Error)
