@@ -276,6 +276,7 @@ Public Class HS
     Public Sub Mark_log_Konsole(box As RichTextBox, text As String, colour As Color)
         Dim start As Integer = box.Find(text, 0, RichTextBoxFinds.MatchCase)
         While start >= 0
+            box.Select(start, text.Length)
             box.SelectionColor = colour
             If start + text.Length >= box.TextLength Then Exit While
             start = box.Find(text, start + text.Length, RichTextBoxFinds.MatchCase)
