@@ -16,7 +16,7 @@ Public Class Erstellen
 
             For Each index As Integer In list.SelectedIndices
                 Dim filename As String = list.Items(index).Text
-                If My.Computer.FileSystem.DirectoryExists(Me.I.P() + "/Server") = True And MsgBox("Wenn du schonmal einen Server erstellt hast wird dieser überschrieben! Willst du das?", MsgBoxStyle.YesNo) = MsgBoxResult.No Then
+                If My.Computer.FileSystem.DirectoryExists(Me.I.P() + "/Server") = True AndAlso MsgBox("Wenn du schonmal einen Server erstellt hast wird dieser überschrieben! Willst du das?", MsgBoxStyle.YesNo) = MsgBoxResult.No Then
                     Exit Sub
                 End If
                 If My.Computer.FileSystem.DirectoryExists(Me.I.P() + "/Server") = True Then
