@@ -1,0 +1,76 @@
+Imports System.Net
+Imports System.Net.Sockets
+Imports System.Reflection
+Imports System.Threading
+
+''' <summary>
+''' The voice server stand-in ($TS3SERVER_STANDIN, from stubs/ts3server/start.sh), started in a
+''' temp folder with the program's default ini on a free query port; ended by Dispose.
+''' </summary>
+Class VoiceServer
+    Implements IDisposable
+    Public Const Passwort As String = "geheim"
+    Public ReadOnly Port As Integer
+    Private ReadOnly ordner As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+    Private ReadOnly prozess As Process
+
+    Sub New(Optional blacklist As String = "")
+        Dim frei As New TcpListener(IPAddress.Loopback, 0)
+        frei.Start()
+        Port = CType(frei.LocalEndpoint, IPEndPoint).Port
+        frei.Stop()
+        Directory.CreateDirectory(ordner)
+        Dim ini As String = Text.Encoding.UTF8.GetString(TS3ServerCreator.My.Resources.ts3server)
+        File.WriteAllText(Path.Combine(ordner, "Ts3Server.INI"), ini.Replace("query_port=10011", "query_port=" & Port))
+        File.WriteAllText(Path.Combine(ordner, "query_ip_blacklist.txt"), blacklist)
+        prozess = Process.Start(New ProcessStartInfo(Environment.GetEnvironmentVariable("TS3SERVER_STANDIN"),
+            "inifile=Ts3Server.INI serveradmin_password=" & Passwort) With {.WorkingDirectory = ordner, .UseShellExecute = False})
+        Dim logs As String = Path.Combine(ordner, "logs")
+        Dialoge.Warte(Function() Directory.Exists(logs) AndAlso Directory.GetFiles(logs).Any(Function(f) Gelesen(f).Contains("listening")))
+    End Sub
+
+    Private Shared Function Gelesen(datei As String) As String
+        Using leser As New StreamReader(New FileStream(datei, FileMode.Open, FileAccess.Read, FileShare.ReadWrite))
+            Return leser.ReadToEnd()
+        End Using
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        prozess.Kill()
+        prozess.WaitForExit()
+        Directory.Delete(ordner, True)
+    End Sub
+End Class
+
+''' <summary>
+''' Drives the program's forms like a user: runs a step with the WinForms synchronization context
+''' that Application.Run would have, answers every modal dialog (MsgBox, Programmfehler) with
+''' "Yes" from a timer and keeps its text, and pumps messages until a condition holds.
+''' </summary>
+Module Dialoge
+    Function Bediene(schritt As Action, Optional fertig As Func(Of Boolean) = Nothing) As List(Of String)
+        SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
+        Dim texte As New List(Of String)
+        Using timer As New Windows.Forms.Timer With {.Interval = 100}
+            AddHandler timer.Tick, Sub()
+                                       For Each dialog In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso f.DialogResult = DialogResult.None).ToList()
+                                           Dim feld = dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                           texte.Add(If(feld Is Nothing, dialog.Text, CStr(feld.GetValue(dialog))))
+                                           dialog.DialogResult = DialogResult.Yes
+                                       Next
+                                   End Sub
+            timer.Start()
+            schritt()
+            If fertig IsNot Nothing Then Warte(fertig)
+        End Using
+        Return texte
+    End Function
+
+    Sub Warte(fertig As Func(Of Boolean))
+        Dim bis As DateTime = DateTime.Now.AddSeconds(30)
+        While Not fertig() AndAlso DateTime.Now < bis
+            Application.DoEvents()
+            Thread.Sleep(20)
+        End While
+    End Sub
+End Module
