@@ -51,15 +51,15 @@ Class Session
                 SyncLock Lock
                     Sessions.Add(Me)
                 End SyncLock
-                Do
-                    Dim line As String = reader.ReadLine()?.Trim()
-                    If line Is Nothing OrElse line.StartsWith("quit", StringComparison.OrdinalIgnoreCase) Then
-                        If line IsNot Nothing Then writer.WriteLine(Ok())
-                        Exit Do
-                    End If
-                    If line <> "" Then writer.WriteLine(Answer(line))
-                Loop
+                Dim line As String = reader.ReadLine()
+                While line IsNot Nothing AndAlso Not line.Trim().Equals("quit", StringComparison.OrdinalIgnoreCase)
+                    If line.Trim() <> "" Then writer.WriteLine(Answer(line.Trim()))
+                    line = reader.ReadLine()
+                End While
+                If line IsNot Nothing Then writer.WriteLine(Ok())
             Catch ex As IOException
+            Catch ex As Exception
+                Log("ERROR", "Query", "connection of " & Address & " ended: " & ex.Message)
             Finally
                 SyncLock Lock
                     Sessions.Remove(Me)
@@ -72,7 +72,10 @@ Class Session
     Private Function Answer(line As String) As String
         Dim parts = line.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
         Dim name As String = parts(0).ToLowerInvariant()
-        values = parts.Skip(1).Where(Function(p) p.Contains("=")).ToDictionary(Function(p) p.Split("="c)(0), Function(p) Unescape(p.Substring(p.IndexOf("="c) + 1)))
+        values = New Dictionary(Of String, String)
+        For Each pair In parts.Skip(1).Where(Function(p) p.Contains("="))
+            values(pair.Split("="c)(0)) = Unescape(pair.Substring(pair.IndexOf("="c) + 1))
+        Next
         words = parts.Skip(1).Where(Function(p) Not p.Contains("=")).Select(AddressOf Unescape).ToList()
         If name <> "login" Then Log("INFO", "Query", "query command from " & Address & ": " & line)
         Try
