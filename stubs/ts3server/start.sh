@@ -4,16 +4,16 @@
 # Exports TS3SERVER_STANDIN=<the bundled ts3server.exe>. Sourced by ../standins.sh.
 TS3SERVER_STANDIN=$STUBS/ts3server/bin/bundle/ts3server.exe
 if [ ! -f "$TS3SERVER_STANDIN" ] || [ -n "$(find "$STUBS/ts3server" -maxdepth 1 \( -name '*.vb' -o -name '*.vbproj' \) -newer "$TS3SERVER_STANDIN")" ]; then
-  dotnet build "$STUBS/ts3server" -v q -nologo >"$RUN/ts3server-build.log" 2>&1 &&
+  mkdir -p "$(dirname "$TS3SERVER_STANDIN")" && dotnet build "$STUBS/ts3server" -v q -nologo >"$RUN/ts3server-build.log" 2>&1 &&
     mkbundle --simple -o "$TS3SERVER_STANDIN" "$STUBS/ts3server/bin/Debug/net48/ts3server.exe" -L /usr/lib/mono/4.5 \
       --machine-config /etc/mono/4.5/machine.config --config /etc/mono/config >>"$RUN/ts3server-build.log" 2>&1 ||
     { cat "$RUN/ts3server-build.log" >&2; return 1; }
 fi
 export TS3SERVER_STANDIN
-# The program unpacks with DotNetZip, which sets a file's attributes from the zip only for entries
-# made on MS-DOS/NTFS; Mono's File.SetAttributes takes attributes with the top bit set as the Unix
-# extension (0x8000, mode in the upper 16 bits), so the regular-file mode 0755 keeps the file
-# executable.
+# The program unpacks with DotNetZip (Erstellen.Install), which applies an entry's attributes with
+# File.SetAttributes only when the entry was made on MS-DOS or NTFS. Mono's File.SetAttributes
+# hands attributes with the top bit set to its own Unix extension (0x8000, mode in the upper 16
+# bits); the regular-file bit of mode 0100755 is that top bit, so ts3server.exe stays executable.
 /usr/bin/python3 - "$TS3SERVER_STANDIN" "$STUBS/ftp/Data" <<'PY'
 import os, sys, zipfile
 bundle, data = sys.argv[1:]
