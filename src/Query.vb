@@ -418,8 +418,8 @@ Friend Module Query
     End Sub
 
     Private Sub QueryDispatcher_BanDetected(sender As Object, e As TS3QueryLib.Core.Common.EventArgs(Of SimpleResponse)) Handles QueryDispatcher.BanDetected
-        Log("You're account was banned!")
         Disconnect()
+        Log("You're account was banned!")
         clearen(False)
     End Sub
 
