@@ -21,10 +21,8 @@ Public Class QueryTests
     <Fact>
     Public Sub A_blacklisted_address_takes_the_ban_path()
         Using server As New VoiceServer(blacklist:="127.0.0.1")
-            Dim konsole As New List(Of String)
-            AddHandler hs.Query_konsole_Box.TextChanged, Sub() konsole.Add(hs.Query_konsole_Box.Text)
             Assert.Empty(Bediene(Sub() Query.Main("127.0.0.1:" & server.Port, VoiceServer.Passwort, "serveradmin")))
-            Assert.Contains(konsole, Function(text) text.Contains("You're account was banned!"))
+            Assert.Contains("You're account was banned!", hs.Query_konsole_Box.Text)
             Assert.True(Query.testconn())
             Assert.Contains("Nicht verbunden", hs.Conninfos.Text)
         End Using
