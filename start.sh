@@ -4,8 +4,8 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 dotnet build src -v q -nologo
+trap 'standins_stop 2>/dev/null' EXIT
 . stubs/standins.sh
-trap standins_stop EXIT
 cd src/bin/Debug/net48
 standins_config TS3ServerCreator.exe.config
 if [ -n "${DISPLAY:-}" ]; then
