@@ -9,9 +9,7 @@ Public Class HSTests
 
     Public Sub New()
         Standins.Use()
-        Using Dialoge.SchliessenWennOffen()
-            hs.Show()
-        End Using
+        Bediene(Sub() hs.Show())
         Directory.CreateDirectory(ordner & "/Server/logs")
     End Sub
 
@@ -104,11 +102,10 @@ Public Class HSTests
 
     <Fact>
     Public Sub Login_with_an_address_without_port_connects_nothing()
+        Seite(hs.QueryKonsole)
         hs.TabControl2.SelectedTab = hs.Login
         hs.Loginadresse.Text = "127.0.0.1"
-        Using Dialoge.SchliessenWennOffen()
-            hs.Login_Login.PerformClick()
-        End Using
+        Assert.Equal({"Die Adresse ist nicht im richtigen Format angegeben: (IP-Adresse:Port)"}, Bediene(Sub() hs.Login_Login.PerformClick()))
         Assert.True(Query.testconn())
         Assert.Same(hs.Login, hs.TabControl2.SelectedTab)
     End Sub

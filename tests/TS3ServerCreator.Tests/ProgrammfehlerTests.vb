@@ -11,9 +11,7 @@ Public Class ProgrammfehlerTests
         Dim eingang As String = Path.Combine(Environment.GetEnvironmentVariable("TS3_MAILDIR"), "new")
         Dim fehler = TS3ServerCreator.My.MyProject.Forms.Programmfehler
         fehler.showerror("Testfehler 4711", "12", "TS3ServerCreator.exe", 5, "HS", "NullReferenceException", "keine")
-        Using Dialoge.SchliessenWennOffen()
-            fehler.Senden()
-        End Using
+        Bediene(Sub() fehler.Senden())
         ' Mono sends the UTF-8 body base64-encoded, after the headers' blank line.
         Dim mail As String = File.ReadAllText(Directory.GetFiles(eingang).Single())
         Dim körper As String = mail.Substring(mail.IndexOf(vbLf & vbLf)).Trim()
