@@ -120,4 +120,44 @@ Public Class HSTests
         Assert.Equal("channelinfo cid=1", hs.Queryinputbox.Text)
         Assert.Same(hs.Query_Konsole, hs.TabControl2.SelectedTab)
     End Sub
+
+    <Fact>
+    Public Sub ServerStarten_starts_the_server_and_ServerStoppen_ends_it()
+        File.Copy(Environment.GetEnvironmentVariable("TS3SERVER_STANDIN"), ordner & "/Server/ts3server.exe", True)
+        File.WriteAllText(ordner & "/Server/Ts3Server.INI", "query_ip=127.0.0.1" & vbLf & "query_port=" & VoiceServer.FreierPort() & vbLf & "logpath=logs" & vbLf)
+        hs.ServerStartenbtn.PerformClick()
+        Warte(Function() Process.GetProcessesByName("ts3server").Any())
+        Dim stoppen = TS3ServerCreator.My.MyProject.Forms.ServerStoppen
+        Dim dialoge = Bediene(Sub()
+                                  stoppen.Show()
+                                  Warte(Function() stoppen.PluginGrid.Rows.Count > 0)
+                                  stoppen.PluginGrid.Rows(0).Selected = True
+                                  stoppen.Button1.PerformClick()
+                              End Sub)
+        Assert.StartsWith("Willst du wirklich den Prozess mit der ID ", dialoge.Single())
+        Assert.Empty(Process.GetProcessesByName("ts3server"))
+        Assert.Equal("Prozesse: 0", stoppen.Anzeige.Text)
+        stoppen.Close()
+    End Sub
+
+    <Fact>
+    Public Sub A_label_with_the_reading_tooltip_is_spoken()
+        File.Delete(ordner & "/SpVoice.wav")
+        Seite(hs.Settings)
+        hs.TabControl1.SelectedTab = hs.Verbindung
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(hs.Label43, {EventArgs.Empty})
+        Assert.True(New FileInfo(ordner & "/SpVoice.wav").Length > 1000)
+    End Sub
+
+    <Fact>
+    Public Sub The_Hamachi_buttons_start_the_installer_download_and_the_client()
+        Dim client As String = TS3ServerCreator.My.MySettings.Default.HamachiClient & ".log"
+        File.Delete(client)
+        Seite(hs.Hamachi)
+        hs.Button6.PerformClick()
+        hs.Button7.PerformClick()
+        Warte(Function() File.Exists(client) AndAlso File.Exists(ordner & "/Hamachi-Setup.exe.log"))
+        Assert.Contains("hamachi-2-ui.exe wurde gestartet", File.ReadAllText(client))
+        Assert.Contains("Hamachi-Setup.exe wurde gestartet", File.ReadAllText(ordner & "/Hamachi-Setup.exe.log"))
+    End Sub
 End Class

@@ -15,10 +15,7 @@ Class VoiceServer
     Private ReadOnly prozess As Process
 
     Sub New(Optional blacklist As String = "")
-        Dim frei As New TcpListener(IPAddress.Loopback, 0)
-        frei.Start()
-        Port = CType(frei.LocalEndpoint, IPEndPoint).Port
-        frei.Stop()
+        Port = FreierPort()
         Directory.CreateDirectory(ordner)
         Dim ini As String = Text.Encoding.UTF8.GetString(TS3ServerCreator.My.Resources.ts3server)
         File.WriteAllText(Path.Combine(ordner, "Ts3Server.INI"), ini.Replace("query_port=10011", "query_port=" & Port))
@@ -28,6 +25,13 @@ Class VoiceServer
         Dim logs As String = Path.Combine(ordner, "logs")
         Dialoge.Warte(Function() Directory.Exists(logs) AndAlso Directory.GetFiles(logs).Any(Function(f) Gelesen(f).Contains("listening")))
     End Sub
+
+    Shared Function FreierPort() As Integer
+        Dim frei As New TcpListener(IPAddress.Loopback, 0)
+        frei.Start()
+        FreierPort = CType(frei.LocalEndpoint, IPEndPoint).Port
+        frei.Stop()
+    End Function
 
     Private Shared Function Gelesen(datei As String) As String
         Using leser As New StreamReader(New FileStream(datei, FileMode.Open, FileAccess.Read, FileShare.ReadWrite))
