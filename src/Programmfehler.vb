@@ -90,10 +90,9 @@ Public Class Programmfehler
                 anhänge.Add(a)
             Next
         End If
-        ' Setting DataSource again to the same list instance does not refresh the ListBox, so it
-        ' is cleared first.
-        ListBox1.DataSource = Nothing
-        ListBox1.DataSource = anhänge
+        ' Filled through Items: a DataSource sets SelectedIndex, which SelectionMode.None refuses.
+        ListBox1.Items.Clear()
+        ListBox1.Items.AddRange(anhänge.ToArray())
     End Sub
 
     Private Sub ListBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox1.SelectedIndexChanged

@@ -49,15 +49,22 @@ End Class
 ''' <summary>
 ''' Drives the program's forms like a user: runs a step with the WinForms synchronization context
 ''' that Application.Run would have, answers every modal dialog (MsgBox, Programmfehler) with
-''' "Yes" from a timer and keeps its text, and pumps messages until a condition holds.
+''' "Yes" from a timer and keeps its text, and pumps messages until a condition holds. A file
+''' dialog gets the file typed into its name box and is opened.
 ''' </summary>
 Module Dialoge
-    Function Bediene(schritt As Action, Optional fertig As Func(Of Boolean) = Nothing) As List(Of String)
+    Function Bediene(schritt As Action, Optional fertig As Func(Of Boolean) = Nothing, Optional datei As String = Nothing) As List(Of String)
         SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
         Dim texte As New List(Of String)
         Using timer As New Windows.Forms.Timer With {.Interval = 100}
             AddHandler timer.Tick, Sub()
                                        For Each dialog In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso f.DialogResult = DialogResult.None).ToList()
+                                           Dim namensfeld = dialog.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(box) box.DropDownStyle = ComboBoxStyle.DropDown)
+                                           If namensfeld IsNot Nothing Then
+                                               namensfeld.Text = datei
+                                               CType(dialog.AcceptButton, Button).PerformClick()
+                                               Continue For
+                                           End If
                                            Dim feld = dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                                            texte.Add(If(feld Is Nothing, dialog.Text, CStr(feld.GetValue(dialog))))
                                            dialog.DialogResult = DialogResult.Yes
