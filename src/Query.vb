@@ -411,15 +411,14 @@ Friend Module Query
     End Sub
 
     Private Sub QueryDispatcher_ServerClosedConnection(sender As Object, e As EventArgs) Handles QueryDispatcher.ServerClosedConnection
-        ' Disconnect clears the console afterwards, so only its own closing line stays visible.
-        Log("Connection to server closed/lost.")
         Disconnect()
+        Log("Connection to server closed/lost.")
         clearen(False)
     End Sub
 
     Private Sub QueryDispatcher_BanDetected(sender As Object, e As TS3QueryLib.Core.Common.EventArgs(Of SimpleResponse)) Handles QueryDispatcher.BanDetected
-        Log("You're account was banned!")
         Disconnect()
+        Log("You're account was banned!")
         clearen(False)
     End Sub
 
@@ -428,8 +427,8 @@ Friend Module Query
         If e.SocketError = SocketError.ConnectionReset Then
             Return
         End If
-        Log("Verbindungsfehler! Verbindung konnte nicht gehalten werden! Socket Error Code: " & CInt(e.SocketError))
         Disconnect()
+        Log("Verbindungsfehler! Verbindung konnte nicht gehalten werden! Socket Error Code: " & CInt(e.SocketError))
         clearen(False)
     End Sub
 

@@ -23,7 +23,7 @@ Public Class QueryTests
         Using server As New VoiceServer(blacklist:="127.0.0.1")
             Assert.Empty(Bediene(Sub() Query.Main("127.0.0.1:" & server.Port, VoiceServer.Passwort, "serveradmin")))
             Assert.DoesNotContain("Führe Login aus", hs.Query_konsole_Box.Text)
-            Assert.Contains("Server Verbindung geschlossen", hs.Query_konsole_Box.Text)
+            Assert.Contains("Server Verbindung geschlossen" & vbCrLf & "You're account was banned!", hs.Query_konsole_Box.Text)
             Assert.True(Query.testconn())
             Assert.Contains("Nicht verbunden", hs.Conninfos.Text)
         End Using
