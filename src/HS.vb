@@ -161,7 +161,9 @@ Public Class HS
     Private Sub ServerStartenbtn_Click(sender As Object, e As EventArgs) Handles ServerStartenbtn.Click
         If Not Server_Erstellt() Then Exit Sub
         Try
-            Dim start As New ProcessStartInfo(I.P() & "/Server/ts3server.exe", "inifile=Ts3Server.INI serveradmin_password=" & My.Settings.PW)
+            ' The password typed in Erstellen, which it writes to Login.INI as [Passwort] Wert=.
+            Dim passwort As String = File.ReadAllLines(I.P() & "/Server/Login.INI").First(Function(zeile) zeile.StartsWith("Wert=")).Substring(5)
+            Dim start As New ProcessStartInfo(I.P() & "/Server/ts3server.exe", "inifile=Ts3Server.INI serveradmin_password=" & passwort)
             start.WorkingDirectory = I.P() & "/Server"
             Process.Start(start)
         Catch

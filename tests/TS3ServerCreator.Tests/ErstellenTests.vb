@@ -2,7 +2,7 @@ Imports TS3ServerCreator
 
 Public Class ErstellenTests
     <Fact>
-    Public Sub Erstellen_installs_the_server_package_from_the_download_server()
+    Public Sub Erstellen_installs_the_server_which_starts_with_the_typed_password()
         Standins.Use()
         Dim ordner As String = Path.Combine(Application.StartupPath, "Server")
         If Directory.Exists(ordner) Then Directory.Delete(ordner, True)
@@ -16,7 +16,20 @@ Public Class ErstellenTests
                               End Sub, Function() erstellen.IsDisposed)
         Assert.Equal("Ts3 Server wurde erstellt!", dialoge.Last())
         Assert.True(File.Exists(Path.Combine(ordner, "ts3server.exe")))
-        Assert.Contains("query_port=10011", File.ReadAllText(Path.Combine(ordner, "Ts3Server.INI")))
-        Assert.Contains("Wert=geheim", File.ReadAllText(Path.Combine(ordner, "Login.INI")))
+        Dim ini As String = Path.Combine(ordner, "Ts3Server.INI")
+        Assert.Contains("query_port=10011", File.ReadAllText(ini))
+        Assert.Null(TS3ServerCreator.My.MySettings.Default.PW)
+
+        ' "Passwort Speichern" was not ticked: the server starts with the typed password all the same.
+        Dim port As Integer = VoiceServer.FreierPort()
+        File.WriteAllText(ini, File.ReadAllText(ini).Replace("query_port=10011", "query_port=" & port))
+        Dim hs As HS = TS3ServerCreator.My.MyProject.Forms.HS
+        Bediene(Sub() hs.Show())
+        VoiceServer.Gestartet(hs, Sub(server)
+                                      VoiceServer.Bereit(ordner)
+                                      Dim login = Bediene(Sub() Query.Main("127.0.0.1:" & port, "geheim", "serveradmin"))
+                                      Query.Disconnect()
+                                      Assert.Contains("error id=0 msg=ok", login.Single())
+                                  End Sub)
     End Sub
 End Class

@@ -125,19 +125,20 @@ Public Class HSTests
     Public Sub ServerStarten_starts_the_server_and_ServerStoppen_ends_it()
         File.Copy(Environment.GetEnvironmentVariable("TS3SERVER_STANDIN"), ordner & "/Server/ts3server.exe", True)
         File.WriteAllText(ordner & "/Server/Ts3Server.INI", "query_ip=127.0.0.1" & vbLf & "query_port=" & VoiceServer.FreierPort() & vbLf & "logpath=logs" & vbLf)
-        hs.ServerStartenbtn.PerformClick()
-        Warte(Function() Process.GetProcessesByName("ts3server").Any())
-        Dim stoppen = TS3ServerCreator.My.MyProject.Forms.ServerStoppen
-        Dim dialoge = Bediene(Sub()
-                                  stoppen.Show()
-                                  Warte(Function() stoppen.PluginGrid.Rows.Count > 0)
-                                  stoppen.PluginGrid.Rows(0).Selected = True
-                                  stoppen.Button1.PerformClick()
-                              End Sub)
-        Assert.StartsWith("Willst du wirklich den Prozess mit der ID ", dialoge.Single())
-        Assert.Empty(Process.GetProcessesByName("ts3server"))
-        Assert.Equal("Prozesse: 0", stoppen.Anzeige.Text)
-        stoppen.Close()
+        File.WriteAllText(ordner & "/Server/Login.INI", "[Passwort]" & vbLf & "Wert=geheim" & vbLf)
+        VoiceServer.Gestartet(hs, Sub(server)
+                                      Dim stoppen = TS3ServerCreator.My.MyProject.Forms.ServerStoppen
+                                      Dim ids = Function() stoppen.PluginGrid.Rows.Cast(Of DataGridViewRow)().Select(Function(zeile) CInt(zeile.Cells(1).Value)).ToList()
+                                      Dim dialoge = Bediene(Sub()
+                                                                stoppen.Show()
+                                                                stoppen.PluginGrid.CurrentCell = stoppen.PluginGrid(0, ids().IndexOf(server.Id))
+                                                                stoppen.Button1.PerformClick()
+                                                            End Sub)
+                                      Assert.Equal({"Willst du wirklich den Prozess mit der ID " & server.Id & " beenden?"}, dialoge)
+                                      Assert.True(server.HasExited)
+                                      Assert.DoesNotContain(server.Id, ids())
+                                      stoppen.Close()
+                                  End Sub)
     End Sub
 
     <Fact>

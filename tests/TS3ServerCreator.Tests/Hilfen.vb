@@ -22,8 +22,33 @@ Class VoiceServer
         File.WriteAllText(Path.Combine(ordner, "query_ip_blacklist.txt"), blacklist)
         prozess = Process.Start(New ProcessStartInfo(Environment.GetEnvironmentVariable("TS3SERVER_STANDIN"),
             "inifile=Ts3Server.INI serveradmin_password=" & Passwort) With {.WorkingDirectory = ordner, .UseShellExecute = False})
+        Bereit(ordner)
+    End Sub
+
+    ''' <summary>Waits until the server in the folder logs that its query port listens.</summary>
+    Shared Sub Bereit(ordner As String)
         Dim logs As String = Path.Combine(ordner, "logs")
         Dialoge.Warte(Function() Directory.Exists(logs) AndAlso Directory.GetFiles(logs).Any(Function(f) Gelesen(f).Contains("listening")))
+    End Sub
+
+    ''' <summary>
+    ''' Clicks ServerStarten, hands the ts3server process that the click started to the step, and
+    ''' ends that process afterwards, also when the step fails.
+    ''' </summary>
+    Shared Sub Gestartet(hs As HS, schritt As Action(Of Process))
+        Dim vorher As Integer() = Process.GetProcessesByName("ts3server").Select(Function(p) p.Id).ToArray()
+        hs.ServerStartenbtn.PerformClick()
+        Dim server As Process = Nothing
+        Dialoge.Warte(Function()
+                          server = Process.GetProcessesByName("ts3server").FirstOrDefault(Function(p) Not vorher.Contains(p.Id))
+                          Return server IsNot Nothing
+                      End Function)
+        Assert.NotNull(server)
+        Try
+            schritt(server)
+        Finally
+            If Not server.HasExited Then server.Kill()
+        End Try
     End Sub
 
     Shared Function FreierPort() As Integer
