@@ -75,12 +75,15 @@ End Class
 ''' Drives the program's forms like a user: runs a step with the WinForms synchronization context
 ''' that Application.Run would have, answers every modal dialog (MsgBox, Programmfehler) with
 ''' "Yes" from a timer and keeps its text, and pumps messages until a condition holds. A file
-''' dialog gets the file typed into its name box and is opened.
+''' dialog gets the file typed into its name box and is opened; the file's folder must hold no pictures.
 ''' </summary>
 Module Dialoge
     Function Bediene(schritt As Action, Optional fertig As Func(Of Boolean) = Nothing, Optional datei As String = Nothing) As List(Of String)
         SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
         Dim texte As New List(Of String)
+        ' Mono's file dialog opens in the folder it used last, and hangs when it closes while it still
+        ' draws the thumbnails of pictures there: it opens in the file's own folder instead.
+        If datei IsNot Nothing Then Type.GetType("System.Windows.Forms.MWFConfig, System.Windows.Forms").GetMethod("SetValue").Invoke(Nothing, {"FileDialog", "LastFolder", Path.GetDirectoryName(datei)})
         Using timer As New Windows.Forms.Timer With {.Interval = 100}
             AddHandler timer.Tick, Sub()
                                        For Each dialog In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso f.DialogResult = DialogResult.None).ToList()

@@ -13,9 +13,6 @@ Public Class ProgrammfehlerTests
         Dim ordner As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
         Dim anhang As String = Path.Combine(ordner, "server_log_4711.txt")
         File.WriteAllText(anhang, "ERROR Port belegt")
-        ' Mono's file dialog opens in the folder it used last, and hangs when it closes while it still
-        ' draws the thumbnails of pictures there: it opens in the attachment's folder instead.
-        Type.GetType("System.Windows.Forms.MWFConfig, System.Windows.Forms").GetMethod("SetValue").Invoke(Nothing, {"FileDialog", "LastFolder", ordner})
         Dim fehler = TS3ServerCreator.My.MyProject.Forms.Programmfehler
         fehler.showerror("Testfehler 4711", "12", "TS3ServerCreator.exe", 5, "HS", "NullReferenceException", "keine")
         fehler.Show()
