@@ -16,7 +16,7 @@ Public Class Erstellen
 
             For Each index As Integer In list.SelectedIndices
                 Dim filename As String = list.Items(index).Text
-                If My.Computer.FileSystem.DirectoryExists(Me.I.P() + "/Server") = True And MsgBox("Wenn du schonmal einen Server erstellt hast wird dieser überschrieben! Willst du das?", MsgBoxStyle.YesNo) = MsgBoxResult.No Then
+                If My.Computer.FileSystem.DirectoryExists(Me.I.P() + "/Server") = True AndAlso MsgBox("Wenn du schonmal einen Server erstellt hast wird dieser überschrieben! Willst du das?", MsgBoxStyle.YesNo) = MsgBoxResult.No Then
                     Exit Sub
                 End If
                 If My.Computer.FileSystem.DirectoryExists(Me.I.P() + "/Server") = True Then
@@ -80,6 +80,7 @@ Public Class Erstellen
             End Using
             Return Data
         Catch ex As Exception
+            MsgBox("Die Server-Versionen konnten nicht geladen werden: " & ex.Message, MsgBoxStyle.Critical)
             Return Data
         End Try
     End Function
@@ -117,8 +118,13 @@ Public Class Erstellen
         Dim source As String = ("" & Me.I.FTPPfad & "/Data/" & filename)
         Dim path As String = (Me.I.P() & "/Server/" & filename)
         wc.Credentials = New NetworkCredential(Me.I.FTPUser, Me.I.FTPPw)
-        wc.DownloadFileAsync(New Uri(source), path)
-        Await Task.Run(Sub() Wait_for_wc())
+        Try
+            Await wc.DownloadFileTaskAsync(New Uri(source), path)
+        Catch ex As Exception
+            Installer.Close()
+            MsgBox("Der Server konnte nicht heruntergeladen werden: " & ex.Message, MsgBoxStyle.Critical)
+            Exit Sub
+        End Try
         Dim server As String = Me.I.P() & "/Server/" & filename
 
         Dim targetDir As String = Me.I.P() + "/Server/"

@@ -7,13 +7,24 @@ Public Class ErstellenTests
         Dim ordner As String = Path.Combine(Application.StartupPath, "Server")
         If Directory.Exists(ordner) Then Directory.Delete(ordner, True)
         Dim erstellen As Erstellen = TS3ServerCreator.My.MyProject.Forms.Erstellen
-        Dim dialoge = Bediene(Sub()
-                                  erstellen.Show()
-                                  erstellen.ListBox1.SelectedIndex = 0
-                                  erstellen.list.Items(0).Selected = True
-                                  erstellen.TextBox1.Text = "geheim"
-                                  erstellen.Button1.PerformClick()
-                              End Sub, Function() erstellen.IsDisposed)
+        Bediene(Sub()
+                    erstellen.Show()
+                    erstellen.ListBox1.SelectedIndex = 0
+                    erstellen.list.Items(0).Selected = True
+                    erstellen.TextBox1.Text = "geheim"
+                End Sub)
+        ' The package has gone from the download server since the list was read: a message says so,
+        ' the installer closes and Erstellen stays open for another try.
+        Dim paket As String = Path.GetFullPath(Path.Combine(Environment.GetEnvironmentVariable("TS3SERVER_STANDIN"), "..", "..", "..", "..", "ftp", "Data", "TS3Server_64Bit.zip"))
+        File.Move(paket, paket & ".weg")
+        Try
+            Dim fehler = Bediene(Sub() erstellen.Button1.PerformClick(), Function() Not Application.OpenForms.OfType(Of Installer)().Any())
+            Assert.Contains("Der Server konnte nicht heruntergeladen werden", fehler.Last())
+        Finally
+            File.Move(paket & ".weg", paket)
+        End Try
+        Assert.False(erstellen.IsDisposed)
+        Dim dialoge = Bediene(Sub() erstellen.Button1.PerformClick(), Function() erstellen.IsDisposed)
         Assert.Equal("Ts3 Server wurde erstellt!", dialoge.Last())
         Assert.True(File.Exists(Path.Combine(ordner, "ts3server.exe")))
         Dim ini As String = Path.Combine(ordner, "Ts3Server.INI")
