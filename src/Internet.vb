@@ -59,10 +59,10 @@ Module Internet
 
     Function Check_Internet() As Boolean
         Dim lpdwFlags As Integer
-        Dim Ret As String = ""
+        Dim Ret As Boolean = False
         If InternetGetConnectedState(lpdwFlags, 0) > 0 Then
             If (lpdwFlags And INTERNET_CONNECTION_CONFIGURED) <> 0 Then
-                Return False
+                Ret = True
             End If
             If (lpdwFlags And INTERNET_CONNECTION_LAN) <> 0 Then
                 Return True

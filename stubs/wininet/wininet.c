@@ -1,10 +1,12 @@
 /* Stand-in for Windows' wininet.dll: only InternetGetConnectedState, which src/Internet.vb calls.
- * Reports a LAN connection (flag 0x2) while a network interface other than loopback is up;
- * otherwise returns 0 with no flags. Built into libwininet.so by start.sh. */
+ * Reports a configured LAN connection (flags 0x40 and 0x2, as Windows commonly does) while a network
+ * interface other than loopback is up; otherwise returns 0 with no flags. Built into libwininet.so
+ * by start.sh. */
 #include <ifaddrs.h>
 #include <net/if.h>
 
 #define INTERNET_CONNECTION_LAN 0x2
+#define INTERNET_CONNECTION_CONFIGURED 0x40
 
 int InternetGetConnectedState(int *lpdwFlags, int dwReserved)
 {
@@ -17,6 +19,6 @@ int InternetGetConnectedState(int *lpdwFlags, int dwReserved)
                 up = 1;
         freeifaddrs(list);
     }
-    *lpdwFlags = up ? INTERNET_CONNECTION_LAN : 0;
+    *lpdwFlags = up ? INTERNET_CONNECTION_CONFIGURED | INTERNET_CONNECTION_LAN : 0;
     return up;
 }

@@ -13,6 +13,6 @@ Public Class InternetTests
     <Fact>
     Public Sub Check_Internet_and_TestInternetConn_report_the_network_connection()
         Assert.True(Internet.Check_Internet())
-        Assert.Equal("Die Internetverbindung erfolgt über ein Netzwerk." & vbNewLine, Internet.TestInternetConn())
+        Assert.Equal("Es ist eine Internetverbindung eingerichtet." & vbNewLine & "Die Internetverbindung erfolgt über ein Netzwerk." & vbNewLine, Internet.TestInternetConn())
     End Sub
 End Class
