@@ -36,14 +36,18 @@ Friend Module Query
         Else
             Dim ipinsplitted As String() = IPin.Split(New Char() {":"c})
             Dim portin As UInt16
-            ' Implicit String to UInt16 conversion. A non-numeric port or one above 65535 throws
-            ' here, and nothing in this method catches it.
-            portin = ipinsplitted(1)
+            ' A non-numeric port or one above 65535 is the wrong format as well.
+            If Not UInt16.TryParse(ipinsplitted(1), portin) Then
+                MsgBox("Die Adresse ist nicht im richtigen Format angegeben: (IP-Adresse:Port)", MsgBoxStyle.Critical)
+                Exit Sub
+            End If
             ServerAddress = ipinsplitted(0)
             Port = portin
             passwort = Passwortin
             Name = namein
-            ' Empties the console so each connection attempt starts with a fresh log.
+            ' Closes a connection that is still open, then empties the console so each connection
+            ' attempt starts with a fresh log.
+            Disconnect()
             clearen(True)
             Run()
         End If
@@ -392,8 +396,9 @@ Friend Module Query
         ' the reponse's IsErroneous-Flag will be set to true, and the
         ' ErrorMessage-Property contains the error message.
         If serverVersionResponse.IsErroneous Then
+            ' Closes the half set-up session, so testconn agrees with the status "Nicht verbunden".
+            Disconnect()
             Log("Could not get server version: " + serverVersionResponse.ErrorMessage)
-            ' Leaves the status text at "Nicht verbunden", though the socket stays open.
             Return
         End If
         ' Read the required values. The parser will parse them right from the raw string.

@@ -6,6 +6,7 @@ Public Class QueryTests
     <Fact>
     Public Sub Login_then_the_lists_and_a_command_come_from_the_server()
         Using server As New VoiceServer()
+            Assert.Contains("(IP-Adresse:Port)", Bediene(Sub() Query.Main("127.0.0.1:99999", VoiceServer.Passwort, "serveradmin")).Single())
             Dim dialoge = Bediene(Sub() Query.Main("127.0.0.1:" & server.Port, VoiceServer.Passwort, "serveradmin"))
             Assert.Contains("error id=0 msg=ok", dialoge.Single())
             Assert.Contains("Verbunden zu: 127.0.0.1:" & server.Port, hs.Conninfos.Text)
