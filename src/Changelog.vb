@@ -31,15 +31,16 @@ Public Class Changelog
     Private Function Get_Log() As String
         If My.Computer.FileSystem.FileExists(i.P & "/Update/Changelog.txt") Then My.Computer.FileSystem.DeleteFile(i.P & "/Update/Changelog.txt")
 
-        Dim WC As Net.WebClient = New Net.WebClient
-        Dim CurDownload As String = My.Settings.ChangelogURL
-        WC.DownloadFile(New Uri(CurDownload), i.P & "/Update/Changelog.txt")
+        Using WC As Net.WebClient = New Net.WebClient
+            Dim CurDownload As String = My.Settings.ChangelogURL
+            WC.DownloadFile(New Uri(CurDownload), i.P & "/Update/Changelog.txt")
 
-        ' DownloadFile returns with the file complete (under Mono, DownloadFileAsync never finished
-        ' while this loop held the form's thread), so this loop ends at once.
-        Do While WC.IsBusy
-            'do nothing
-        Loop
+            ' DownloadFile returns with the file complete (under Mono, DownloadFileAsync never finished
+            ' while this loop held the form's thread), so this loop ends at once.
+            Do While WC.IsBusy
+                'do nothing
+            Loop
+        End Using
         Dim r As String
         Using p As StreamReader = File.OpenText(i.P & "/Update/Changelog.txt")
             Do Until p.Peek < 0

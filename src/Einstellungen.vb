@@ -75,7 +75,7 @@ Module Einstellungen
         Dim list As String() = {"machine_id", "default_voice_port", "voice_ip", "licensepath",
                                 "filetransfer_port", "filetransfer_ip", "query_port", "query_ip",
                                 "dbplugin", "dbpluginparameter", "dbsqlpath", "dbsqlcreatepath",
-                                "dblogkeepdays", "logpath", "dbconnections", "dbconnections", "dbclientkeepdays",
+                                "dblogkeepdays", "logpath", "dbconnections", "dbclientkeepdays",
                                 "create_default_virtualserver", "clear_database", "query_skipbruteforcecheck",
                                 "logquerycommands", "logappend"
                                }

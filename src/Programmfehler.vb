@@ -50,8 +50,9 @@ Public Class Programmfehler
 
     Private anhänge As New List(Of String)
     Sub Senden()
+        Dim newmail As New MailMessage()
+        Dim smtp As SmtpClient = Nothing
         Try
-            Dim newmail As New MailMessage()
             newmail.From = New MailAddress(I.SMTPMail)
             newmail.To.Add("fehlerberichte@reports.example")
             newmail.Subject = "Fehlerbericht-TS3ServerCreator"
@@ -64,7 +65,7 @@ Public Class Programmfehler
                 newmail.Attachments.Add(New Net.Mail.Attachment(l))
             Next
             System.Threading.Thread.Sleep(200)
-            Dim smtp As New SmtpClient(I.SMTPServer)
+            smtp = New SmtpClient(I.SMTPServer)
             smtp.Port = I.SMTPPort
             smtp.Credentials = New System.Net.NetworkCredential(I.SMTPMail, I.E)
             smtp.EnableSsl = True
@@ -76,6 +77,10 @@ Public Class Programmfehler
         Catch ex As Exception
             MessageBox.Show("Bei der Datenweiterleitung trat der Fehler '" & ex.Message & "' auf! Bitte Probiere es später erneut", "Support anfordern", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Me.Enabled = True
+        Finally
+            ' Releases the attached files.
+            newmail.Dispose()
+            If smtp IsNot Nothing Then smtp.Dispose()
         End Try
 
     End Sub

@@ -22,6 +22,7 @@ Public Class ServerStoppen
                 ' whole refresh.
                 PluginGrid.Rows.Add(x.ProcessName, x.Id, x.BasePriority, x.Handle, x.StartTime, x.Responding)
             End If
+            x.Dispose()
         Next
         ' AllowUserToAddRows is off, so there is no empty new row and the count equals the number
         ' of matched processes.
@@ -61,6 +62,7 @@ Public Class ServerStoppen
         ' WaitForExit blocks the window until the process is gone, so the refreshed list no longer
         ' shows it.
         proz.WaitForExit()
+        proz.Dispose()
         Get_Werte()
     End Sub
 
