@@ -78,7 +78,8 @@ Public Class Programmfehler
             MessageBox.Show("Bei der Datenweiterleitung trat der Fehler '" & ex.Message & "' auf! Bitte Probiere es später erneut", "Support anfordern", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Me.Enabled = True
         Finally
-            ' Releases the attached files.
+            ' Releases the attached files; under Mono, MailMessage.Dispose leaves its attachments open.
+            newmail.Attachments.Dispose()
             newmail.Dispose()
             If smtp IsNot Nothing Then smtp.Dispose()
         End Try
