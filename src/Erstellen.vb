@@ -46,10 +46,6 @@ Public Class Erstellen
         INI_Bild(list)
     End Sub
 
-    Private Sub Wait_for_wc()
-        Do While wc.IsBusy = True
-        Loop
-    End Sub
     Private Sub Entpacke_Standart_Settings_Ini()
 
         Dim writer As New System.IO.BinaryWriter(New System.IO.FileStream((I.P() + "/Server/Ts3Server.INI"), IO.FileMode.Create))
