@@ -5,7 +5,7 @@ Partial Class HS
     Friend WithEvents logwatcher As System.IO.FileSystemWatcher
 
 
-    Dim LOg_Konsole_Inhalt As String
+    Dim Log_Konsole_Inhalt As String
     Public Query_IP As String
     Public query_User As String
     Public Query_PW As String
@@ -45,7 +45,7 @@ Partial Class HS
     Friend WithEvents Abfragebtn As System.Windows.Forms.Label
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
-    Friend WithEvents Sorucepanel As System.Windows.Forms.Panel
+    Friend WithEvents Sourcepanel As System.Windows.Forms.Panel
     Friend WithEvents Dateibtn As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox

@@ -62,7 +62,7 @@ Partial Class HS
         Me.Abfragebtn = New System.Windows.Forms.Label()
         Me.Label6 = New System.Windows.Forms.Label()
         Me.PictureBox4 = New System.Windows.Forms.PictureBox()
-        Me.Sorucepanel = New System.Windows.Forms.Panel()
+        Me.Sourcepanel = New System.Windows.Forms.Panel()
         Me.Dateibtn = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.PictureBox2 = New System.Windows.Forms.PictureBox()
@@ -319,7 +319,7 @@ Partial Class HS
         CType(Me.PictureBox3, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Abfragepanel.SuspendLayout()
         CType(Me.PictureBox4, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.Sorucepanel.SuspendLayout()
+        Me.Sourcepanel.SuspendLayout()
         CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Verbindungspanel.SuspendLayout()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -649,7 +649,7 @@ Partial Class HS
         Me.Settings.Controls.Add(Me.Datenbankpanel)
         Me.Settings.Controls.Add(Me.Dateipanel)
         Me.Settings.Controls.Add(Me.Abfragepanel)
-        Me.Settings.Controls.Add(Me.Sorucepanel)
+        Me.Settings.Controls.Add(Me.Sourcepanel)
         Me.Settings.Controls.Add(Me.Verbindungspanel)
         Me.Settings.Controls.Add(Me.TabControl1)
         Me.Settings.Location = New System.Drawing.Point(4, 22)
@@ -965,17 +965,17 @@ Partial Class HS
         Me.PictureBox4.TabIndex = 0
         Me.PictureBox4.TabStop = False
         '
-        'Sorucepanel
+        'Sourcepanel
         '
-        Me.Sorucepanel.BackColor = System.Drawing.Color.Gainsboro
-        Me.Sorucepanel.Controls.Add(Me.Dateibtn)
-        Me.Sorucepanel.Controls.Add(Me.Label2)
-        Me.Sorucepanel.Controls.Add(Me.PictureBox2)
-        Me.Sorucepanel.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.Sorucepanel.Location = New System.Drawing.Point(2, 73)
-        Me.Sorucepanel.Name = "Sorucepanel"
-        Me.Sorucepanel.Size = New System.Drawing.Size(309, 65)
-        Me.Sorucepanel.TabIndex = 8
+        Me.Sourcepanel.BackColor = System.Drawing.Color.Gainsboro
+        Me.Sourcepanel.Controls.Add(Me.Dateibtn)
+        Me.Sourcepanel.Controls.Add(Me.Label2)
+        Me.Sourcepanel.Controls.Add(Me.PictureBox2)
+        Me.Sourcepanel.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Sourcepanel.Location = New System.Drawing.Point(2, 73)
+        Me.Sourcepanel.Name = "Sourcepanel"
+        Me.Sourcepanel.Size = New System.Drawing.Size(309, 65)
+        Me.Sourcepanel.TabIndex = 8
         '
         'Dateibtn
         '
@@ -3714,8 +3714,8 @@ Partial Class HS
         Me.Abfragepanel.ResumeLayout(False)
         Me.Abfragepanel.PerformLayout()
         CType(Me.PictureBox4, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.Sorucepanel.ResumeLayout(False)
-        Me.Sorucepanel.PerformLayout()
+        Me.Sourcepanel.ResumeLayout(False)
+        Me.Sourcepanel.PerformLayout()
         CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Verbindungspanel.ResumeLayout(False)
         Me.Verbindungspanel.PerformLayout()

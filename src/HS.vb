@@ -182,11 +182,11 @@ Public Class HS
     ''' picture picks that page.
     ''' </summary>
     Private Sub Seitenpanel_Click(sender As Object, e As EventArgs) Handles Verbindungspanel.Click, Verbindungbtn.Click, PictureBox1.Click,
-            Sorucepanel.Click, Dateibtn.Click, PictureBox2.Click, Abfragepanel.Click, Abfragebtn.Click, PictureBox4.Click,
+            Sourcepanel.Click, Dateibtn.Click, PictureBox2.Click, Abfragepanel.Click, Abfragebtn.Click, PictureBox4.Click,
             Dateipanel.Click, Filetbtn.Click, PictureBox3.Click, Datenbankpanel.Click, Datenbankbutton.Click, PictureBox6.Click,
             Logspanel.Click, Logsbtn.Click, PictureBox5.Click, whitelistpanel.Click, Whitelistbtn.Click, PictureBox8.Click,
             blacklistpanel.Click, blacklistbtn.Click, PictureBox7.Click
-        Dim panels As Control() = {Verbindungspanel, Sorucepanel, Abfragepanel, Dateipanel, Datenbankpanel, Logspanel, whitelistpanel, blacklistpanel}
+        Dim panels As Control() = {Verbindungspanel, Sourcepanel, Abfragepanel, Dateipanel, Datenbankpanel, Logspanel, whitelistpanel, blacklistpanel}
         TabControl1.SelectedIndex = Array.IndexOf(panels, If(TypeOf sender Is Panel, sender, sender.Parent))
     End Sub
 
@@ -254,9 +254,9 @@ Public Class HS
         If neuester Is Nothing Then Exit Sub
         ' The server keeps the file open for writing.
         Using leser As New StreamReader(New FileStream(neuester.FullName, FileMode.Open, FileAccess.Read, FileShare.ReadWrite))
-            LOg_Konsole_Inhalt = leser.ReadToEnd
+            Log_Konsole_Inhalt = leser.ReadToEnd
         End Using
-        KonsoleBox.Text = LOg_Konsole_Inhalt
+        KonsoleBox.Text = Log_Konsole_Inhalt
         If Farbig_Log_Konsole.Checked Then
             Mark_log_Konsole(KonsoleBox, "INFO", Color.Green)
             Mark_log_Konsole(KonsoleBox, "WARNING", Color.Orange)
