@@ -29,11 +29,11 @@ Public Class Changelog
     End Sub
 
     Private Function Get_Log() As String
-        If My.Computer.FileSystem.FileExists(i.P & "/Update/Changelog.txt") Then My.Computer.FileSystem.DeleteFile(i.P & "/Update/Changelog.txt")
+        If My.Computer.FileSystem.FileExists(i.Programmpfad & "/Update/Changelog.txt") Then My.Computer.FileSystem.DeleteFile(i.Programmpfad & "/Update/Changelog.txt")
 
         Using WC As Net.WebClient = New Net.WebClient
             Dim CurDownload As String = My.Settings.ChangelogURL
-            WC.DownloadFile(New Uri(CurDownload), i.P & "/Update/Changelog.txt")
+            WC.DownloadFile(New Uri(CurDownload), i.Programmpfad & "/Update/Changelog.txt")
 
             ' DownloadFile returns with the file complete (under Mono, DownloadFileAsync never finished
             ' while this loop held the form's thread), so this loop ends at once.
@@ -42,7 +42,7 @@ Public Class Changelog
             Loop
         End Using
         Dim r As String
-        Using p As StreamReader = File.OpenText(i.P & "/Update/Changelog.txt")
+        Using p As StreamReader = File.OpenText(i.Programmpfad & "/Update/Changelog.txt")
             Do Until p.Peek < 0
                 r &= p.ReadLine & vbNewLine
             Loop
@@ -77,6 +77,6 @@ Public Class Changelog
     End Function
 
     Private Sub Login_Login_Click(sender As Object, e As EventArgs) Handles Login_Login.Click
-        Process.Start(i.P & "/Update/Changelog.txt")
+        Process.Start(i.Programmpfad & "/Update/Changelog.txt")
     End Sub
 End Class

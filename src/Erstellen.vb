@@ -16,10 +16,10 @@ Public Class Erstellen
 
             For Each index As Integer In list.SelectedIndices
                 Dim filename As String = list.Items(index).Text
-                If My.Computer.FileSystem.DirectoryExists(Me.I.P() + "/Server") = True AndAlso MsgBox("Wenn du schonmal einen Server erstellt hast wird dieser überschrieben! Willst du das?", MsgBoxStyle.YesNo) = MsgBoxResult.No Then
+                If My.Computer.FileSystem.DirectoryExists(Me.I.Programmpfad() + "/Server") = True AndAlso MsgBox("Wenn du schonmal einen Server erstellt hast wird dieser überschrieben! Willst du das?", MsgBoxStyle.YesNo) = MsgBoxResult.No Then
                     Exit Sub
                 End If
-                If My.Computer.FileSystem.DirectoryExists(Me.I.P() + "/Server") = True Then
+                If My.Computer.FileSystem.DirectoryExists(Me.I.Programmpfad() + "/Server") = True Then
 
                 End If
                 Installer.Show()
@@ -48,7 +48,7 @@ Public Class Erstellen
 
     Private Sub Entpacke_Standart_Settings_Ini()
 
-        Dim writer As New System.IO.BinaryWriter(New System.IO.FileStream((I.P() + "/Server/Ts3Server.INI"), IO.FileMode.Create))
+        Dim writer As New System.IO.BinaryWriter(New System.IO.FileStream((I.Programmpfad() + "/Server/Ts3Server.INI"), IO.FileMode.Create))
         writer.Write(My.Resources.ts3server)
         writer.Close()
     End Sub
@@ -100,19 +100,19 @@ Public Class Erstellen
     End Function
     Private Async Sub Install(filename As String)
 
-        If My.Computer.FileSystem.DirectoryExists(Me.I.P() + "/Server") = False Then
+        If My.Computer.FileSystem.DirectoryExists(Me.I.Programmpfad() + "/Server") = False Then
 
-            MkDir(Me.I.P() + "/Server")
+            MkDir(Me.I.Programmpfad() + "/Server")
         End If
 
-        Dim Erfolg = INIsave.WritePrivateProfileString("Passwort", "Wert", TextBox1.Text, Me.I.P() + "/Server/Login.INI")
+        Dim Erfolg = INIsave.WritePrivateProfileString("Passwort", "Wert", TextBox1.Text, Me.I.Programmpfad() + "/Server/Login.INI")
         If Erfolg Then
 
         End If
 
         Entpacke_Standart_Settings_Ini()
         Dim source As String = ("" & Me.I.FTPPfad & "/Data/" & filename)
-        Dim path As String = (Me.I.P() & "/Server/" & filename)
+        Dim path As String = (Me.I.Programmpfad() & "/Server/" & filename)
         wc.Credentials = New NetworkCredential(Me.I.FTPUser, Me.I.FTPPw)
         Try
             Await wc.DownloadFileTaskAsync(New Uri(source), path)
@@ -121,9 +121,9 @@ Public Class Erstellen
             MsgBox("Der Server konnte nicht heruntergeladen werden: " & ex.Message, MsgBoxStyle.Critical)
             Exit Sub
         End Try
-        Dim server As String = Me.I.P() & "/Server/" & filename
+        Dim server As String = Me.I.Programmpfad() & "/Server/" & filename
 
-        Dim targetDir As String = Me.I.P() + "/Server/"
+        Dim targetDir As String = Me.I.Programmpfad() + "/Server/"
 
         Using myzip As ZipFile = ZipFile.Read(server)
 

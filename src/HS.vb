@@ -13,10 +13,10 @@ Public Class HS
             liste.View = View.Details
         Next
         Aktualisieren()
-        For Each seite As String In Directory.GetFiles(I.P() & "/Erste_Schritte", "*.txt").OrderBy(Function(d) d)
+        For Each seite As String In Directory.GetFiles(I.Programmpfad() & "/Erste_Schritte", "*.txt").OrderBy(Function(d) d)
             ES_View.Items.Add(Path.GetFileNameWithoutExtension(seite)).Tag = seite
         Next
-        For Each zeile As String In File.ReadAllLines(I.P() & "/Query_Befehle.txt")
+        For Each zeile As String In File.ReadAllLines(I.Programmpfad() & "/Query_Befehle.txt")
             ' One command per line: name|usage|description.
             Dim teile As String() = zeile.Split("|"c)
             CommandSammlung.Items.Add(teile(0)).Tag = teile
@@ -39,7 +39,7 @@ Public Class HS
     ''' Shows the message and returns False while no server has been created in the program folder.
     ''' </summary>
     Private Function Server_Erstellt() As Boolean
-        If Directory.Exists(I.P() & "/Server") Then Return True
+        If Directory.Exists(I.Programmpfad() & "/Server") Then Return True
         MsgBox("Es wurde noch kein Server erstellt. Erstelle zuerst einen Server.", MsgBoxStyle.Exclamation)
         Return False
     End Function
@@ -63,8 +63,8 @@ Public Class HS
             Internet.Download_News()
             Internet.Download_News_Images()
             Neuigkeiten_View.Items.Clear()
-            If Directory.Exists(I.P() & "/Text_News") Then
-                For Each news As String In Directory.GetFiles(I.P() & "/Text_News")
+            If Directory.Exists(I.Programmpfad() & "/Text_News") Then
+                For Each news As String In Directory.GetFiles(I.Programmpfad() & "/Text_News")
                     Neuigkeiten_View.Items.Add(Path.GetFileNameWithoutExtension(news)).Tag = news
                 Next
             End If
@@ -96,7 +96,7 @@ Public Class HS
             Dim titel As String = liste.SelectedItems(0).Text
             Info_Seite.Titel.Text = titel
             Info_Seite.A_Text.Text = File.ReadAllText(liste.SelectedItems(0).Tag)
-            Dim bilder As String() = Directory.GetFiles(I.P() & "/Images", titel & "_*").OrderBy(Function(d) d).ToArray
+            Dim bilder As String() = Directory.GetFiles(I.Programmpfad() & "/Images", titel & "_*").OrderBy(Function(d) d).ToArray
             Dim boxen As PictureBox() = {Info_Seite.Bild1, Info_Seite.Bild2, Info_Seite.Bild3}
             For nr As Integer = 0 To boxen.Length - 1
                 boxen(nr).Image = If(nr < bilder.Length, Image.FromFile(bilder(nr)), Nothing)
@@ -138,12 +138,12 @@ Public Class HS
     Private Sub HSControl_SelectedIndexChanged(sender As Object, e As EventArgs) Handles HSControl.SelectedIndexChanged
         Try
             If HSControl.SelectedTab Is Settings Then
-                Einstellungen.Read_Out_Settings(I.P() & "/Server/Ts3Server.INI")
-                Allowed_IP_I.Text = Einstellungen.Get_Whitelist(I.P() & "/Server/query_ip_whitelist.txt")
-                Unallowed_ips_I.Text = Einstellungen.Get_blacklist(I.P() & "/Server/query_ip_blacklist.txt")
+                Einstellungen.Read_Out_Settings(I.Programmpfad() & "/Server/Ts3Server.INI")
+                Allowed_IP_I.Text = Einstellungen.Get_Whitelist(I.Programmpfad() & "/Server/query_ip_whitelist.txt")
+                Unallowed_ips_I.Text = Einstellungen.Get_blacklist(I.Programmpfad() & "/Server/query_ip_blacklist.txt")
             ElseIf HSControl.SelectedTab Is Konsole Then
-                If logwatcher Is Nothing AndAlso Directory.Exists(I.P() & "/Server/logs") Then
-                    logwatcher = New FileSystemWatcher(I.P() & "/Server/logs") With {.SynchronizingObject = Me, .EnableRaisingEvents = True}
+                If logwatcher Is Nothing AndAlso Directory.Exists(I.Programmpfad() & "/Server/logs") Then
+                    logwatcher = New FileSystemWatcher(I.Programmpfad() & "/Server/logs") With {.SynchronizingObject = Me, .EnableRaisingEvents = True}
                 End If
                 Log_Laden()
             End If
@@ -162,9 +162,9 @@ Public Class HS
         If Not Server_Erstellt() Then Exit Sub
         Try
             ' The password typed in Erstellen, which it writes to Login.INI as [Passwort] Wert=.
-            Dim passwort As String = File.ReadAllLines(I.P() & "/Server/Login.INI").First(Function(zeile) zeile.StartsWith("Wert=")).Substring(5)
-            Dim start As New ProcessStartInfo(I.P() & "/Server/ts3server.exe", "inifile=Ts3Server.INI serveradmin_password=" & passwort)
-            start.WorkingDirectory = I.P() & "/Server"
+            Dim passwort As String = File.ReadAllLines(I.Programmpfad() & "/Server/Login.INI").First(Function(zeile) zeile.StartsWith("Wert=")).Substring(5)
+            Dim start As New ProcessStartInfo(I.Programmpfad() & "/Server/ts3server.exe", "inifile=Ts3Server.INI serveradmin_password=" & passwort)
+            start.WorkingDirectory = I.Programmpfad() & "/Server"
             Process.Start(start)
         Catch
             Fehler()
@@ -200,7 +200,7 @@ Public Class HS
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click, PictureBox9.Click
         If Not Server_Erstellt() Then Exit Sub
         Try
-            Einstellungen.Ride_Settings(I.P() & "/Server/Ts3Server.INI")
+            Einstellungen.Ride_Settings(I.Programmpfad() & "/Server/Ts3Server.INI")
             MsgBox("Die Einstellungen wurden gespeichert.", MsgBoxStyle.Information)
         Catch
             Fehler()
@@ -209,12 +209,12 @@ Public Class HS
 
     Private Sub Save_Whitelist_Click(sender As Object, e As EventArgs) Handles Save_Whitelist.Click
         If Not Server_Erstellt() Then Exit Sub
-        File.WriteAllText(I.P() & "/Server/query_ip_whitelist.txt", Allowed_IP_I.Text)
+        File.WriteAllText(I.Programmpfad() & "/Server/query_ip_whitelist.txt", Allowed_IP_I.Text)
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         If Not Server_Erstellt() Then Exit Sub
-        File.WriteAllText(I.P() & "/Server/query_ip_blacklist.txt", Unallowed_ips_I.Text)
+        File.WriteAllText(I.Programmpfad() & "/Server/query_ip_blacklist.txt", Unallowed_ips_I.Text)
     End Sub
 
     Private Sub Label102_Click(sender As Object, e As EventArgs) Handles Label102.Click
@@ -249,8 +249,8 @@ Public Class HS
     ''' Shows the newest log file of the server, coloured when "Log mit Farben" is checked.
     ''' </summary>
     Private Sub Log_Laden()
-        If Not Directory.Exists(I.P() & "/Server/logs") Then Exit Sub
-        Dim neuester As FileInfo = New DirectoryInfo(I.P() & "/Server/logs").GetFiles().OrderBy(Function(d) d.LastWriteTimeUtc).LastOrDefault
+        If Not Directory.Exists(I.Programmpfad() & "/Server/logs") Then Exit Sub
+        Dim neuester As FileInfo = New DirectoryInfo(I.Programmpfad() & "/Server/logs").GetFiles().OrderBy(Function(d) d.LastWriteTimeUtc).LastOrDefault
         If neuester Is Nothing Then Exit Sub
         ' The server keeps the file open for writing.
         Using leser As New StreamReader(New FileStream(neuester.FullName, FileMode.Open, FileAccess.Read, FileShare.ReadWrite))
@@ -408,7 +408,7 @@ Public Class HS
     ''' </summary>
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
         Try
-            Dim ziel As String = I.P() & "/" & Path.GetFileName(New Uri(My.Settings.HamachiDownload).LocalPath)
+            Dim ziel As String = I.Programmpfad() & "/" & Path.GetFileName(New Uri(My.Settings.HamachiDownload).LocalPath)
             My.Computer.Network.DownloadFile(My.Settings.HamachiDownload, ziel, "", "", False, 100000, True)
             Process.Start(ziel)
         Catch

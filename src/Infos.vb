@@ -9,8 +9,8 @@ Public Class Infos
 	Public SMTPPort As Integer = 587
 	Public SMTPServer As String = My.Settings.SMTPServer
 	Public SMTPMail As String = "noreply@mailer.example"
-	Public E As String = "<SMTP_PASSWORD>"
-	Function P() As String
+	Public SMTPPw As String = "<SMTP_PASSWORD>"
+	Function Programmpfad() As String
 		Dim _Pfad As String = Application.StartupPath
 		If Is_Debug() Then Return "D:\Prog Projekte\TsServerManager\Programm\TS3ServerCreator"
 		Return _Pfad

@@ -108,10 +108,10 @@ Module Internet
             Dim l As New Infos
             ' The folder is wiped and recreated so news removed on the server does not linger
             ' locally.
-            If System.IO.Directory.Exists(l.P() & "\Text_News") = True Then
-                System.IO.Directory.Delete(l.P() & "\Text_News", True)
+            If System.IO.Directory.Exists(l.Programmpfad() & "\Text_News") = True Then
+                System.IO.Directory.Delete(l.Programmpfad() & "\Text_News", True)
             End If
-            MkDir(l.P() & "\Text_News")
+            MkDir(l.Programmpfad() & "\Text_News")
             Dim ftpRequest1 As System.Net.FtpWebRequest = System.Net.FtpWebRequest.Create(l.FTPPfad & "/News") 'server und Zielverzeichnis angeben.
             ftpRequest1.Method = "NLST"
             ftpRequest1.Credentials = New System.Net.NetworkCredential(l.FTPUser, l.FTPPw)
@@ -123,10 +123,10 @@ Module Internet
                     ' A failing file is skipped without stopping the rest of the list. Errors in
                     ' the listing itself are swallowed by the outer Try.
                     Try
-                        Dim target As String = l.P() & "\Text_News" & "\" & file
+                        Dim target As String = l.Programmpfad() & "\Text_News" & "\" & file
                         ' Names from the server are joined into a local path, so anything
                         ' resolving outside the target folder, such as "..\x", is not downloaded.
-                        If IsInsideFolder(l.P() & "\Text_News", target) Then
+                        If IsInsideFolder(l.Programmpfad() & "\Text_News", target) Then
                             My.Computer.Network.DownloadFile(l.FTPPfad & "/News" & "/" & file, target, l.FTPUser, l.FTPPw)
                         End If
                     Catch ex As Exception
@@ -153,8 +153,8 @@ Module Internet
                 While sw.EndOfStream = False
                     Dim file = sw.ReadLine
                     Try
-                        Dim target As String = l.P() & "\Images" & "\" & file
-                        If IsInsideFolder(l.P() & "\Images", target) Then
+                        Dim target As String = l.Programmpfad() & "\Images" & "\" & file
+                        If IsInsideFolder(l.Programmpfad() & "\Images", target) Then
                             My.Computer.Network.DownloadFile(l.FTPPfad & "/Images" & "/" & file, target, l.FTPUser, l.FTPPw)
                         End If
                     Catch ex As Exception
@@ -173,12 +173,12 @@ Module Internet
         Dim l As New Infos
         Try
             ' The old copy is deleted first so a stale version number is never read back.
-            If System.IO.File.Exists(l.P() & "\Update\Version") = True Then
-                System.IO.File.Delete(l.P() & "\Update\Version")
+            If System.IO.File.Exists(l.Programmpfad() & "\Update\Version") = True Then
+                System.IO.File.Delete(l.Programmpfad() & "\Update\Version")
             End If
-            My.Computer.Network.DownloadFile(l.FTPPfad & "/Update" & "/" & "New_Version.txt", l.P() & "\Update" & "\" & "Version", l.FTPUser, l.FTPPw)
+            My.Computer.Network.DownloadFile(l.FTPPfad & "/Update" & "/" & "New_Version.txt", l.Programmpfad() & "\Update" & "\" & "Version", l.FTPUser, l.FTPPw)
             Dim V_v As String
-            Using reader As System.IO.StreamReader = System.IO.File.OpenText(l.P() & "\Update" & "\" & "Version")
+            Using reader As System.IO.StreamReader = System.IO.File.OpenText(l.Programmpfad() & "\Update" & "\" & "Version")
                 ' ReadToEnd consumes everything, so this loop body runs at most once.
                 While reader.Peek() >= 0
                     V_v = reader.ReadToEnd()

@@ -67,7 +67,7 @@ Public Class Programmfehler
             System.Threading.Thread.Sleep(200)
             smtp = New SmtpClient(I.SMTPServer)
             smtp.Port = I.SMTPPort
-            smtp.Credentials = New System.Net.NetworkCredential(I.SMTPMail, I.E)
+            smtp.Credentials = New System.Net.NetworkCredential(I.SMTPMail, I.SMTPPw)
             smtp.EnableSsl = True
             smtp.Send(newmail)
             MsgBox("Der Fehlerbericht wurde versendet! Wir danken ihnen dass sie uns dabei unterstützen das Programm weiter zu verbessern. Sollten die Probleme weiterhin bestehen kontaktieren sie bitte den Support ", MsgBoxStyle.Information)

@@ -5,7 +5,7 @@ Imports TS3ServerCreator
 ''' </summary>
 Public Class HSTests
     Private ReadOnly hs As HS = TS3ServerCreator.My.MyProject.Forms.HS
-    Private ReadOnly ordner As String = New Infos().P()
+    Private ReadOnly ordner As String = New Infos().Programmpfad()
 
     Public Sub New()
         Standins.Use()
