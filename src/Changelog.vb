@@ -32,8 +32,7 @@ Public Class Changelog
         If My.Computer.FileSystem.FileExists(i.Programmpfad & "/Update/Changelog.txt") Then My.Computer.FileSystem.DeleteFile(i.Programmpfad & "/Update/Changelog.txt")
 
         Using WC As Net.WebClient = New Net.WebClient
-            Dim CurDownload As String = My.Settings.ChangelogURL
-            WC.DownloadFile(New Uri(CurDownload), i.Programmpfad & "/Update/Changelog.txt")
+            WC.DownloadFile(New Uri(My.Settings.ChangelogURL), i.Programmpfad & "/Update/Changelog.txt")
 
             ' DownloadFile returns with the file complete (under Mono, DownloadFileAsync never finished
             ' while this loop held the form's thread), so this loop ends at once.

@@ -84,10 +84,10 @@ Public Class Erstellen
     Private Sub wc_DownloadProgressChanged(sender As Object, e As System.Net.DownloadProgressChangedEventArgs) Handles wc.DownloadProgressChanged
         If Installer.Visible = False Then Exit Sub
         Installer.aktprozess.Invoke(Sub() Installer.aktprozess.Text = "Downloader")
-        Installer.Proz.Invoke(Sub() Installer.Proz.Text = "" + CStr(e.ProgressPercentage) + "%")
+        Installer.Proz.Invoke(Sub() Installer.Proz.Text = CStr(e.ProgressPercentage) + "%")
         Installer.mProgress.Invoke(Sub() Installer.mProgress.Width = e.ProgressPercentage * 4)
-        Installer.heruntergeladen.Invoke(Sub() Installer.heruntergeladen.Text = "" + CStr(e.BytesReceived) + " b/ " & CStr(e.TotalBytesToReceive) + "b")
-        Installer.Output.Invoke(Sub() Installer.Output.Text = "" + "Lade herunter...")
+        Installer.heruntergeladen.Invoke(Sub() Installer.heruntergeladen.Text = CStr(e.BytesReceived) + " b/ " & CStr(e.TotalBytesToReceive) + "b")
+        Installer.Output.Invoke(Sub() Installer.Output.Text = "Lade herunter...")
     End Sub
     Private Sub Erstellen_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
 
@@ -111,8 +111,8 @@ Public Class Erstellen
         End If
 
         Entpacke_Standart_Settings_Ini()
-        Dim source As String = ("" & Me.I.FTPPfad & "/Data/" & filename)
-        Dim path As String = (Me.I.Programmpfad() & "/Server/" & filename)
+        Dim source As String = Me.I.FTPPfad & "/Data/" & filename
+        Dim path As String = Me.I.Programmpfad() & "/Server/" & filename
         wc.Credentials = New NetworkCredential(Me.I.FTPUser, Me.I.FTPPw)
         Try
             Await wc.DownloadFileTaskAsync(New Uri(source), path)
@@ -121,11 +121,9 @@ Public Class Erstellen
             MsgBox("Der Server konnte nicht heruntergeladen werden: " & ex.Message, MsgBoxStyle.Critical)
             Exit Sub
         End Try
-        Dim server As String = Me.I.Programmpfad() & "/Server/" & filename
-
         Dim targetDir As String = Me.I.Programmpfad() + "/Server/"
 
-        Using myzip As ZipFile = ZipFile.Read(server)
+        Using myzip As ZipFile = ZipFile.Read(path)
 
             AddHandler myzip.ExtractProgress, AddressOf Installer.MyextractProgress
             For Each entry In myzip
@@ -144,7 +142,7 @@ Public Class Erstellen
             Case 0
                 Try
                     For Each Data In Data_Server()
-                        If Data.ToString.Contains("64Bit") Then
+                        If Data.Contains("64Bit") Then
 
                             list.Items.Add(Data)
                             list.Items(list.Items.Count - 1).ImageIndex = 0
@@ -159,7 +157,7 @@ Public Class Erstellen
             Case 1
                 Try
                     For Each Data In Data_Server()
-                        If Data.ToString.Contains("32Bit") Then
+                        If Data.Contains("32Bit") Then
                             list.Items.Add(Data)
                             list.Items(list.Items.Count - 1).ImageIndex = 0
                         End If

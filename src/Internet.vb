@@ -177,11 +177,11 @@ Module Internet
                 System.IO.File.Delete(l.Programmpfad() & "\Update\Version")
             End If
             My.Computer.Network.DownloadFile(l.FTPPfad & "/Update" & "/" & "New_Version.txt", l.Programmpfad() & "\Update" & "\" & "Version", l.FTPUser, l.FTPPw)
-            Dim V_v As String
+            Dim Versionstext As String
             Using reader As System.IO.StreamReader = System.IO.File.OpenText(l.Programmpfad() & "\Update" & "\" & "Version")
                 ' ReadToEnd consumes everything, so this loop body runs at most once.
                 While reader.Peek() >= 0
-                    V_v = reader.ReadToEnd()
+                    Versionstext = reader.ReadToEnd()
                 End While
             End Using
 
@@ -189,8 +189,8 @@ Module Internet
                 ' The implicit conversion throws on non-numeric text, which the inner Catch turns
                 ' into its own error string. On success callers get digits only. Every failure
                 ' string starts with "Update_ERRROR:".
-                Dim M01 As Integer = V_v
-                Return CStr(M01)
+                Dim Versionsnummer As Integer = Versionstext
+                Return CStr(Versionsnummer)
             Catch ex As Exception
                 Return "Update_ERRROR: Version kann nicht gefiltert werden"
             End Try

@@ -408,7 +408,7 @@ Friend Module Query
         Dim buildString As String = serverVersionResponse.Build
         Dim statustext As String = serverVersionResponse.StatusText
         Log("Verbindung abgeschlossen")
-        HS.Conninfos.Text = "Verbindungs-Informationen:" + vbCrLf + "Verbunden zu: " + ServerAddress.ToString + ":" + Port.ToString + "               Status: " + statustext + vbCrLf + "Server Version: " + versionString + vbCrLf + "Platform: " + platformString + vbCrLf + "Build: " + buildString
+        HS.Conninfos.Text = "Verbindungs-Informationen:" + vbCrLf + "Verbunden zu: " + ServerAddress + ":" + Port.ToString + "               Status: " + statustext + vbCrLf + "Server Version: " + versionString + vbCrLf + "Platform: " + platformString + vbCrLf + "Build: " + buildString
         ' The raw whoami output is logged so the console shows the logged-in identity.
         Dim result As String = QueryRunner.SendRaw("whoami")
         Log(result)
