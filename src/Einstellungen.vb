@@ -91,53 +91,53 @@ Module Einstellungen
     Public Sub Ride_Settings(ByVal Path As String)
         Dim NeueListe As New List(Of String)
         ' A key in the list without a matching Case below produces no line.
-        For Each dozeneinstellung As String In Setting_paramter()
-            Select Case dozeneinstellung
+        For Each einstellung As String In Setting_paramter()
+            Select Case einstellung
                 Case "machine_id"
-                    NeueListe.Add(dozeneinstellung & "=" & HS.maschine_ID_i.Text)
+                    NeueListe.Add(einstellung & "=" & HS.maschine_ID_i.Text)
                 Case "default_voice_port"
-                    NeueListe.Add(dozeneinstellung & "=" & HS.Standart_Port_I.Text)
+                    NeueListe.Add(einstellung & "=" & HS.Standart_Port_I.Text)
                 Case "voice_ip"
-                    NeueListe.Add(dozeneinstellung & "=" & HS.Standart_IP_I.Text)
+                    NeueListe.Add(einstellung & "=" & HS.Standart_IP_I.Text)
                 Case "licensepath"
-                    NeueListe.Add(dozeneinstellung & "=" & HS.Standart_LizensPfad_I.Text)
+                    NeueListe.Add(einstellung & "=" & HS.Standart_LizensPfad_I.Text)
                 Case "filetransfer_port"
-                    NeueListe.Add(dozeneinstellung & "=" & HS.Filet_port_I.Text)
+                    NeueListe.Add(einstellung & "=" & HS.Filet_port_I.Text)
                 Case "filetransfer_ip"
-                    NeueListe.Add(dozeneinstellung & "=" & HS.Datei_Ip_I.Text)
+                    NeueListe.Add(einstellung & "=" & HS.Datei_Ip_I.Text)
                 Case "query_port"
-                    NeueListe.Add(dozeneinstellung & "=" & HS.Query_port_i.Text)
+                    NeueListe.Add(einstellung & "=" & HS.Query_port_i.Text)
                 Case "query_ip"
-                    NeueListe.Add(dozeneinstellung & "=" & HS.query_IP_I.Text)
+                    NeueListe.Add(einstellung & "=" & HS.query_IP_I.Text)
 
                 Case "dbplugin"
-                    NeueListe.Add(dozeneinstellung & "=" & HS.DB_Plugin_I.Text)
+                    NeueListe.Add(einstellung & "=" & HS.DB_Plugin_I.Text)
                 Case "dbpluginparameter"
-                    NeueListe.Add(dozeneinstellung & "=" & HS.Db_Plugin_Parameter_I.Text)
+                    NeueListe.Add(einstellung & "=" & HS.Db_Plugin_Parameter_I.Text)
                 Case "dbsqlpath"
-                    NeueListe.Add(dozeneinstellung & "=" & HS.DB_SQL_Path_I.Text)
+                    NeueListe.Add(einstellung & "=" & HS.DB_SQL_Path_I.Text)
                 Case "dbsqlcreatepath"
-                    NeueListe.Add(dozeneinstellung & "=" & HS.Db_SQL_Createpath_I.Text)
+                    NeueListe.Add(einstellung & "=" & HS.Db_SQL_Createpath_I.Text)
                 Case "dblogkeepdays"
-                    NeueListe.Add(dozeneinstellung & "=" & HS.Db_logstage_I.Text)
+                    NeueListe.Add(einstellung & "=" & HS.Db_logstage_I.Text)
                 Case "logpath"
-                    NeueListe.Add(dozeneinstellung & "=" & HS.Logs_Savepath_I.Text)
+                    NeueListe.Add(einstellung & "=" & HS.Logs_Savepath_I.Text)
                 Case "dbconnections"
-                    NeueListe.Add(dozeneinstellung & "=" & HS.Dbconnections_I.Text)
+                    NeueListe.Add(einstellung & "=" & HS.Dbconnections_I.Text)
                 Case "dbclientkeepdays"
-                    NeueListe.Add(dozeneinstellung & "=" & HS.Db_logclientstage_I.Text)
+                    NeueListe.Add(einstellung & "=" & HS.Db_logclientstage_I.Text)
 
                 Case "create_default_virtualserver"
                     ' Checkboxes are written as 0 or 1, the form Set_Boolean_Binär reads back.
-                    NeueListe.Add(dozeneinstellung & "=" & Get_Boolean_Binär(HS.CreateVServer_I))
+                    NeueListe.Add(einstellung & "=" & Get_Boolean_Binär(HS.CreateVServer_I))
                 Case "clear_database"
-                    NeueListe.Add(dozeneinstellung & "=" & Get_Boolean_Binär(HS.Delete_DB_I))
+                    NeueListe.Add(einstellung & "=" & Get_Boolean_Binär(HS.Delete_DB_I))
                 Case "query_skipbruteforcecheck"
-                    NeueListe.Add(dozeneinstellung & "=" & Get_Boolean_Binär(HS.Skipbf_I))
+                    NeueListe.Add(einstellung & "=" & Get_Boolean_Binär(HS.Skipbf_I))
                 Case "logquerycommands"
-                    NeueListe.Add(dozeneinstellung & "=" & Get_Boolean_Binär(HS.Log_OnOff_I))
+                    NeueListe.Add(einstellung & "=" & Get_Boolean_Binär(HS.Log_OnOff_I))
                 Case "logappend"
-                    NeueListe.Add(dozeneinstellung & "=" & Get_Boolean_Binär(HS.Appendlog_I))
+                    NeueListe.Add(einstellung & "=" & Get_Boolean_Binär(HS.Appendlog_I))
             End Select
         Next
         ' CreateText truncates or creates the file, so any line not rebuilt above is lost from it.
