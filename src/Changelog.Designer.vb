@@ -29,7 +29,7 @@ Partial Class Changelog
         Me.Unterschrift = New System.Windows.Forms.Label()
         Me.Points = New System.Windows.Forms.Label()
         Me.Panel1 = New System.Windows.Forms.Panel()
-        Me.Login_Login = New System.Windows.Forms.Button()
+        Me.Aufrufenbtn = New System.Windows.Forms.Button()
         Me.Panel1.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -107,21 +107,21 @@ Partial Class Changelog
         Me.Panel1.Size = New System.Drawing.Size(514, 400)
         Me.Panel1.TabIndex = 151
         '
-        'Login_Login
+        'Aufrufenbtn
         '
-        Me.Login_Login.BackColor = System.Drawing.SystemColors.ControlDark
-        Me.Login_Login.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.Login_Login.FlatAppearance.BorderSize = 0
-        Me.Login_Login.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Login_Login.Font = New System.Drawing.Font("Nobile", 8.0!, System.Drawing.FontStyle.Bold)
-        Me.Login_Login.ForeColor = System.Drawing.SystemColors.Control
-        Me.Login_Login.ImageAlign = System.Drawing.ContentAlignment.TopCenter
-        Me.Login_Login.Location = New System.Drawing.Point(1, 567)
-        Me.Login_Login.Name = "Login_Login"
-        Me.Login_Login.Size = New System.Drawing.Size(142, 27)
-        Me.Login_Login.TabIndex = 158
-        Me.Login_Login.Text = "Changelog aufrufen"
-        Me.Login_Login.UseVisualStyleBackColor = False
+        Me.Aufrufenbtn.BackColor = System.Drawing.SystemColors.ControlDark
+        Me.Aufrufenbtn.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Aufrufenbtn.FlatAppearance.BorderSize = 0
+        Me.Aufrufenbtn.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Aufrufenbtn.Font = New System.Drawing.Font("Nobile", 8.0!, System.Drawing.FontStyle.Bold)
+        Me.Aufrufenbtn.ForeColor = System.Drawing.SystemColors.Control
+        Me.Aufrufenbtn.ImageAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.Aufrufenbtn.Location = New System.Drawing.Point(1, 567)
+        Me.Aufrufenbtn.Name = "Aufrufenbtn"
+        Me.Aufrufenbtn.Size = New System.Drawing.Size(142, 27)
+        Me.Aufrufenbtn.TabIndex = 158
+        Me.Aufrufenbtn.Text = "Changelog aufrufen"
+        Me.Aufrufenbtn.UseVisualStyleBackColor = False
         '
         'Changelog
         '
@@ -129,7 +129,7 @@ Partial Class Changelog
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.White
         Me.ClientSize = New System.Drawing.Size(541, 595)
-        Me.Controls.Add(Me.Login_Login)
+        Me.Controls.Add(Me.Aufrufenbtn)
         Me.Controls.Add(Me.Panel1)
         Me.Controls.Add(Me.Unterschrift)
         Me.Controls.Add(Me.XLLbl)
@@ -152,5 +152,5 @@ Partial Class Changelog
     Friend WithEvents Unterschrift As Label
     Friend WithEvents Points As Label
     Friend WithEvents Panel1 As Panel
-    Friend WithEvents Login_Login As Button
+    Friend WithEvents Aufrufenbtn As Button
 End Class

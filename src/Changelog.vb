@@ -75,7 +75,7 @@ Public Class Changelog
         Return l
     End Function
 
-    Private Sub Login_Login_Click(sender As Object, e As EventArgs) Handles Login_Login.Click
+    Private Sub Aufrufenbtn_Click(sender As Object, e As EventArgs) Handles Aufrufenbtn.Click
         Process.Start(i.Programmpfad & "/Update/Changelog.txt")
     End Sub
 End Class

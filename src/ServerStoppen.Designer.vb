@@ -26,10 +26,10 @@ Partial Class ServerStoppen
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.Button1 = New System.Windows.Forms.Button()
-        Me.PluginGrid = New System.Windows.Forms.DataGridView()
+        Me.ProzessGrid = New System.Windows.Forms.DataGridView()
         Me.Anzeige = New System.Windows.Forms.Label()
         Me.MenuStrip1.SuspendLayout()
-        CType(Me.PluginGrid, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ProzessGrid, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'MenuStrip1
@@ -57,13 +57,13 @@ Partial Class ServerStoppen
         Me.Button1.Text = "Prozess Beenden"
         Me.Button1.UseVisualStyleBackColor = True
         '
-        'PluginGrid
+        'ProzessGrid
         '
-        Me.PluginGrid.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.PluginGrid.Location = New System.Drawing.Point(3, 32)
-        Me.PluginGrid.Name = "PluginGrid"
-        Me.PluginGrid.Size = New System.Drawing.Size(533, 186)
-        Me.PluginGrid.TabIndex = 3
+        Me.ProzessGrid.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.ProzessGrid.Location = New System.Drawing.Point(3, 32)
+        Me.ProzessGrid.Name = "ProzessGrid"
+        Me.ProzessGrid.Size = New System.Drawing.Size(533, 186)
+        Me.ProzessGrid.TabIndex = 3
         '
         'Anzeige
         '
@@ -81,7 +81,7 @@ Partial Class ServerStoppen
         Me.BackColor = System.Drawing.Color.White
         Me.ClientSize = New System.Drawing.Size(540, 259)
         Me.Controls.Add(Me.Anzeige)
-        Me.Controls.Add(Me.PluginGrid)
+        Me.Controls.Add(Me.ProzessGrid)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.MenuStrip1)
         Me.ForeColor = System.Drawing.SystemColors.ControlText
@@ -93,7 +93,7 @@ Partial Class ServerStoppen
         Me.Text = "ServerStoppen"
         Me.MenuStrip1.ResumeLayout(False)
         Me.MenuStrip1.PerformLayout()
-        CType(Me.PluginGrid, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ProzessGrid, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
@@ -102,6 +102,6 @@ Partial Class ServerStoppen
     Friend WithEvents MenuStrip1 As MenuStrip
     Friend WithEvents ToolStripMenuItem1 As ToolStripMenuItem
     Friend WithEvents Button1 As Button
-    Friend WithEvents PluginGrid As DataGridView
+    Friend WithEvents ProzessGrid As DataGridView
     Friend WithEvents Anzeige As Label
 End Class

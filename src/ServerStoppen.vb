@@ -13,20 +13,20 @@ Public Class ServerStoppen
 
     Private Sub Get_Werte()
         ' The rows are cleared first so that each refresh does not add duplicate rows.
-        PluginGrid.Rows.Clear()
+        ProzessGrid.Rows.Clear()
         Dim proc As Process() = Process.GetProcesses
         For Each x In proc
             If x.ProcessName = "ts3server" Then
                 ' The values must stay in the same order as the columns added in GridView. Reading
                 ' Handle or StartTime can throw if access to the process is denied, which ends the
                 ' whole refresh.
-                PluginGrid.Rows.Add(x.ProcessName, x.Id, x.BasePriority, x.Handle, x.StartTime, x.Responding)
+                ProzessGrid.Rows.Add(x.ProcessName, x.Id, x.BasePriority, x.Handle, x.StartTime, x.Responding)
             End If
             x.Dispose()
         Next
         ' AllowUserToAddRows is off, so there is no empty new row and the count equals the number
         ' of matched processes.
-        Anzeige.Text = "Prozesse: " & PluginGrid.Rows.Count.ToString
+        Anzeige.Text = "Prozesse: " & ProzessGrid.Rows.Count.ToString
     End Sub
     Private Sub ServerStoppen_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
         Try
@@ -41,11 +41,11 @@ Public Class ServerStoppen
     Private Sub Stoppen()
         Dim id As Integer
         Dim proz As Process
-        For Each row In PluginGrid.SelectedRows
+        For Each row In ProzessGrid.SelectedRows
             ' Column 1 holds the process ID because GridView adds the columns in the order name,
             ' ID, priority, handle, start time, responding. MultiSelect is off, so at most one row
             ' is read.
-            id = CInt(PluginGrid(1, PluginGrid.Rows.IndexOf(row)).Value)
+            id = CInt(ProzessGrid(1, ProzessGrid.Rows.IndexOf(row)).Value)
         Next
         ' The ID stays 0 when no row is selected, so nothing is stopped.
         If id = 0 Then Exit Sub
@@ -67,30 +67,30 @@ Public Class ServerStoppen
     End Sub
 
     Private Sub GridView()
-        PluginGrid.BackgroundColor = Color.White 'Set Grid Farbe des Hintergrundes
-        PluginGrid.BorderStyle = BorderStyle.FixedSingle 'Rand
-        PluginGrid.AllowUserToAddRows = False 'Zeilen können vom Nutzer nicht hinzugefügt werden
-        PluginGrid.AllowUserToDeleteRows = False 'Zeilen können vom Nutzer nicht gelöscht werden
-        PluginGrid.AllowUserToOrderColumns = False 'Nutzer kann die Spalten nicht verschieben
-        PluginGrid.ReadOnly = True 'Nur Lesen. Daten können nicht manipuliert werden.
-        PluginGrid.SelectionMode = DataGridViewSelectionMode.FullRowSelect 'Ganze Zeile wird beim Anklicken markiert
-        PluginGrid.MultiSelect = False 'Es sind keine Mehrfachauswahlen möglich
-        PluginGrid.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.None 'Autosize der Zellinhalte ist deaktiviert
-        PluginGrid.AllowUserToResizeColumns = False 'Die größe der Spalten kann vom User nicht geändert werden
-        PluginGrid.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing 'Die Spalte kann vom User nicht geändert werden.
-        PluginGrid.AllowUserToResizeRows = False
-        PluginGrid.ColumnHeadersHeight = 40
-        PluginGrid.RowHeadersWidthSizeMode = DataGridViewRowHeadersWidthSizeMode.DisableResizing
-        PluginGrid.BorderStyle = BorderStyle.None
-        PluginGrid.DefaultCellStyle.SelectionBackColor = Color.LightCyan
-        PluginGrid.DefaultCellStyle.SelectionForeColor = Color.Black
-        PluginGrid.RowHeadersDefaultCellStyle.SelectionBackColor = Color.Empty
-        PluginGrid.RowsDefaultCellStyle.BackColor = Color.WhiteSmoke
-        PluginGrid.AlternatingRowsDefaultCellStyle.BackColor = Color.WhiteSmoke
-        PluginGrid.ColumnHeadersDefaultCellStyle.ForeColor = Color.MediumSeaGreen
-        PluginGrid.ColumnHeadersDefaultCellStyle.BackColor = Color.MediumSeaGreen
-        PluginGrid.RowHeadersDefaultCellStyle.BackColor = Color.MediumSeaGreen
-        PluginGrid.RowHeadersBorderStyle = DataGridViewHeaderBorderStyle.None
+        ProzessGrid.BackgroundColor = Color.White 'Set Grid Farbe des Hintergrundes
+        ProzessGrid.BorderStyle = BorderStyle.FixedSingle 'Rand
+        ProzessGrid.AllowUserToAddRows = False 'Zeilen können vom Nutzer nicht hinzugefügt werden
+        ProzessGrid.AllowUserToDeleteRows = False 'Zeilen können vom Nutzer nicht gelöscht werden
+        ProzessGrid.AllowUserToOrderColumns = False 'Nutzer kann die Spalten nicht verschieben
+        ProzessGrid.ReadOnly = True 'Nur Lesen. Daten können nicht manipuliert werden.
+        ProzessGrid.SelectionMode = DataGridViewSelectionMode.FullRowSelect 'Ganze Zeile wird beim Anklicken markiert
+        ProzessGrid.MultiSelect = False 'Es sind keine Mehrfachauswahlen möglich
+        ProzessGrid.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.None 'Autosize der Zellinhalte ist deaktiviert
+        ProzessGrid.AllowUserToResizeColumns = False 'Die größe der Spalten kann vom User nicht geändert werden
+        ProzessGrid.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing 'Die Spalte kann vom User nicht geändert werden.
+        ProzessGrid.AllowUserToResizeRows = False
+        ProzessGrid.ColumnHeadersHeight = 40
+        ProzessGrid.RowHeadersWidthSizeMode = DataGridViewRowHeadersWidthSizeMode.DisableResizing
+        ProzessGrid.BorderStyle = BorderStyle.None
+        ProzessGrid.DefaultCellStyle.SelectionBackColor = Color.LightCyan
+        ProzessGrid.DefaultCellStyle.SelectionForeColor = Color.Black
+        ProzessGrid.RowHeadersDefaultCellStyle.SelectionBackColor = Color.Empty
+        ProzessGrid.RowsDefaultCellStyle.BackColor = Color.WhiteSmoke
+        ProzessGrid.AlternatingRowsDefaultCellStyle.BackColor = Color.WhiteSmoke
+        ProzessGrid.ColumnHeadersDefaultCellStyle.ForeColor = Color.MediumSeaGreen
+        ProzessGrid.ColumnHeadersDefaultCellStyle.BackColor = Color.MediumSeaGreen
+        ProzessGrid.RowHeadersDefaultCellStyle.BackColor = Color.MediumSeaGreen
+        ProzessGrid.RowHeadersBorderStyle = DataGridViewHeaderBorderStyle.None
 
         Dim PNameColumn As New DataGridViewTextBoxColumn
         Dim PIDColumn As New DataGridViewTextBoxColumn
@@ -101,27 +101,27 @@ Public Class ServerStoppen
 
         PNameColumn.HeaderText = "Prozessname"
         PNameColumn.Width = 80
-        PluginGrid.Columns.Add(PNameColumn)
+        ProzessGrid.Columns.Add(PNameColumn)
 
         PIDColumn.HeaderText = "ProzessID"
         PIDColumn.Width = 60
-        PluginGrid.Columns.Add(PIDColumn)
+        ProzessGrid.Columns.Add(PIDColumn)
 
         PPriorColumn.HeaderText = "Priorität"
         PPriorColumn.Width = 60
-        PluginGrid.Columns.Add(PPriorColumn)
+        ProzessGrid.Columns.Add(PPriorColumn)
 
         PHandleColumn.HeaderText = "Prozess Handle"
         PHandleColumn.Width = 60
-        PluginGrid.Columns.Add(PHandleColumn)
+        ProzessGrid.Columns.Add(PHandleColumn)
 
         PStartColumn.HeaderText = "Startzeit"
         PStartColumn.Width = 120
-        PluginGrid.Columns.Add(PStartColumn)
+        ProzessGrid.Columns.Add(PStartColumn)
 
         PRespColumn.HeaderText = "reagiert?"
         PRespColumn.Width = 70
-        PluginGrid.Columns.Add(PRespColumn)
+        ProzessGrid.Columns.Add(PRespColumn)
     End Sub
 
     Private Sub ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem1.Click

@@ -128,10 +128,10 @@ Public Class HSTests
         File.WriteAllText(ordner & "/Server/Login.INI", "[Passwort]" & vbLf & "Wert=geheim" & vbLf)
         VoiceServer.Gestartet(hs, Sub(server)
                                       Dim stoppen = TS3ServerCreator.My.MyProject.Forms.ServerStoppen
-                                      Dim ids = Function() stoppen.PluginGrid.Rows.Cast(Of DataGridViewRow)().Select(Function(zeile) CInt(zeile.Cells(1).Value)).ToList()
+                                      Dim ids = Function() stoppen.ProzessGrid.Rows.Cast(Of DataGridViewRow)().Select(Function(zeile) CInt(zeile.Cells(1).Value)).ToList()
                                       Dim dialoge = Bediene(Sub()
                                                                 stoppen.Show()
-                                                                stoppen.PluginGrid.CurrentCell = stoppen.PluginGrid(0, ids().IndexOf(server.Id))
+                                                                stoppen.ProzessGrid.CurrentCell = stoppen.ProzessGrid(0, ids().IndexOf(server.Id))
                                                                 stoppen.Button1.PerformClick()
                                                             End Sub)
                                       Assert.Equal({"Willst du wirklich den Prozess mit der ID " & server.Id & " beenden?"}, dialoge)
