@@ -33,12 +33,6 @@ Public Class Changelog
 
         Using WC As Net.WebClient = New Net.WebClient
             WC.DownloadFile(New Uri(My.Settings.ChangelogURL), i.Programmpfad & "/Update/Changelog.txt")
-
-            ' DownloadFile returns with the file complete (under Mono, DownloadFileAsync never finished
-            ' while this loop held the form's thread), so this loop ends at once.
-            Do While WC.IsBusy
-                'do nothing
-            Loop
         End Using
         Dim r As String
         Using p As StreamReader = File.OpenText(i.Programmpfad & "/Update/Changelog.txt")
